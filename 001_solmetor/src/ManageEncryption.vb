@@ -1,0 +1,46 @@
+Option Explicit On
+Option Strict On
+Friend Class ManageEncryption
+    Private key() As Byte = {}
+    Private IV() As Byte = {&H12, &H34, &H56, &H78, &H90, &HAB, &HCD, &HEF}
+
+    Public Function DeCryptData(ByVal stringToDecrypt As String, ByVal sEncryptionKey As String) As String
+        Dim inputByteArray(stringToDecrypt.Length) As Byte
+
+        Try
+            key = System.Text.Encoding.UTF8.GetBytes(Microsoft.VisualBasic.Left(sEncryptionKey, 8))
+            Dim des As New System.Security.Cryptography.DESCryptoServiceProvider()
+            inputByteArray = Convert.FromBase64String(stringToDecrypt)
+            Dim ms As New System.IO.MemoryStream()
+            Dim cs As New System.Security.Cryptography.CryptoStream(ms, des.CreateDecryptor(key, IV), System.Security.Cryptography.CryptoStreamMode.Write)
+            cs.Write(inputByteArray, 0, inputByteArray.Length)
+            cs.FlushFinalBlock()
+            Dim encoding As System.Text.Encoding = System.Text.Encoding.UTF8
+            Return encoding.GetString(ms.ToArray)
+        Catch e As System.Exception
+
+            Return e.Message
+
+        End Try
+    End Function
+
+    Public Function EncryptData(ByVal stringToEncrypt As String, ByVal SEncryptionKey As String) As String
+
+        Try
+            key = System.Text.Encoding.UTF8.GetBytes(Microsoft.VisualBasic.Left(SEncryptionKey, 8))
+            Dim des As New System.Security.Cryptography.DESCryptoServiceProvider()
+            Dim inputByteArray() As Byte
+            inputByteArray = System.Text.Encoding.UTF8.GetBytes(stringToEncrypt)
+            Dim ms As New System.IO.MemoryStream()
+            Dim cs As New System.Security.Cryptography.CryptoStream(ms, des.CreateEncryptor(key, IV), System.Security.Cryptography.CryptoStreamMode.Write)
+            cs.Write(inputByteArray, 0, inputByteArray.Length)
+            cs.FlushFinalBlock()
+            Return Convert.ToBase64String(ms.ToArray)
+        Catch e As System.Exception
+
+            Return e.Message
+
+        End Try
+    End Function
+
+End Class
