@@ -1,6 +1,6 @@
 Imports EmpTimeClock
-Imports EmpTimeClock.csCompany
-Imports EmpTimeClock.csSystemSettings
+Imports solmetor.csCompany
+Imports solmetor.csSystemSettings
 
 Friend Class frmOptions
     Inherits DevExpress.XtraEditors.XtraForm
@@ -22,7 +22,7 @@ Friend Class frmOptions
         End If
     End Sub
     Private Sub LoadCompanyInformation()
-        Dim ss As New EmpTimeClock.csSystemSettings
+        Dim ss As New csSystemSettings
 
         Dim wkBeginTime As String = ""
         Dim sHour As String = ""

@@ -41,6 +41,7 @@ namespace EmpGlobal
                 System.IO.StreamReader r;
                 string sRF;
                 
+                sErr = "";
                 sPath = System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData);
                 sPath += "\\PRIREVEL Time Clock\\DataLocation.txt";
                 if (System.IO.File.Exists(sPath))
@@ -61,11 +62,14 @@ namespace EmpGlobal
                             sL = sR;
                         }
                     }
+                    if (sL == "") sErr = "The saved data location " + sRF + " cannot be used; the local database is used instead.";
                 }
                 return sL;
             }
         }
 
         string sConn = "";
+        // Set by Conn when DataLocation.txt names no usable database file; empty otherwise.
+        public string sErr = "";
     }
 }

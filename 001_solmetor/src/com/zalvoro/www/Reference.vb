@@ -34,7 +34,7 @@ Namespace com.zalvoro.www
 
         Public Sub New()
             MyBase.New
-            Me.Url = "https://www.timeclock-vendor.example/reg/service.asmx"
+            Me.Url = Global.solmetor.My.MySettings.Default.PRIREVEL_Time_Clock_com_zalvoro_www_Service
             If (Me.IsLocalFileSystemWebService(Me.Url) = true) Then
                 ' This goes through the shadowed setter, which marks the flag true, so the next
                 ' line must follow it to reset the flag to false.
