@@ -147,6 +147,7 @@ Public Class frmCreateAccount
                             frmMainNew.GlobalForm.Show()
                             frmMain.SetHeaderInfo()
                             System.Windows.Forms.MessageBox.Show("Update complete")
+                            Me.Close()
                         End If
                     End If
 
@@ -166,6 +167,7 @@ Public Class frmCreateAccount
         frmActivate.Close()
         frmMainNew.GlobalForm.Show()
         frmMain.SetHeaderInfo()
+        Me.Close()
     End Sub
     Private Sub frmCreateAccount_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim clsC As New csCompany

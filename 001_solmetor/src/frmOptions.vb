@@ -397,4 +397,15 @@ Friend Class frmOptions
 
 
     End Sub
+    ''' <summary>
+    ''' The Yes/No list for the auto-deduct combo: row 0 Yes, row 1 No.
+    ''' </summary>
+    Private Function YesNo() As DataTable
+        Dim StsTbl As New DataTable("YesNo")
+
+        StsTbl.Columns.Add("YesNo")
+        StsTbl.Rows.Add("Yes")
+        StsTbl.Rows.Add("No")
+        Return StsTbl
+    End Function
 End Class

@@ -9,6 +9,13 @@ Friend Class frmPrintOptionMult
     Private dtDays As New DataTable("Days")
     Private dtEmployees As New DataTable("Employees")
     Private dtReportData As New DataTable("ReportDate")
+    ''' <summary>
+    ''' The procedure the report runs (with "_AutoLunch" added when AutoLunch is on). frmPrintOption, the
+    ''' single employee report, inherits this form, sets its own and adds its parameter in SetProcParameters.
+    ''' </summary>
+    Protected sProcName As String = "sp_Emp_Payroll_Process_All"
+    Protected Overridable Sub SetProcParameters(ByVal cReportData As EmpData.csData)
+    End Sub
     Private Sub frmPrintOption_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The default range is the last seven days up to today.
@@ -109,16 +116,17 @@ Friend Class frmPrintOptionMult
 
         ' Both procedures take the same date parameters. AutoLunch only picks which one runs.
         If cSettings.AutoLunch = 0 Then
-            cReportData.SetSelectCommand("sp_Emp_Payroll_Process_All")
+            cReportData.SetSelectCommand(sProcName)
             cReportData.SetParameterDateTime("@BeginDate", Convert.ToDateTime(sDateFrom))
             cReportData.SetParameterDateTime("@EndDate", Convert.ToDateTime(sDateTo))
 
         Else
-            cReportData.SetSelectCommand("sp_Emp_Payroll_Process_All_AutoLunch")
+            cReportData.SetSelectCommand(sProcName & "_AutoLunch")
             cReportData.SetParameterDateTime("@BeginDate", Convert.ToDateTime(sDateFrom))
             cReportData.SetParameterDateTime("@EndDate", Convert.ToDateTime(sDateTo))
 
         End If
+        SetProcParameters(cReportData)
 
         cReportData.ExecuteSelectSQL()
 

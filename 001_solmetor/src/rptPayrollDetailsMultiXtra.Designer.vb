@@ -31,9 +31,6 @@ Class rptPayrollDetailsMultiXtra
         Me.PunchType1 = New DevExpress.XtraReports.UI.XRLabel
         Me.RHours1 = New DevExpress.XtraReports.UI.XRLabel
         Me.RMinutes1 = New DevExpress.XtraReports.UI.XRLabel
-        Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter
-        Me.OleDbCommand1 = New System.Data.OleDb.OleDbCommand
-        Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
         Me.GroupHeader1 = New DevExpress.XtraReports.UI.GroupHeaderBand
         Me.GroupNameEmployee1 = New DevExpress.XtraReports.UI.XRLabel
         Me.Text6 = New DevExpress.XtraReports.UI.XRLabel
@@ -178,20 +175,6 @@ Class rptPayrollDetailsMultiXtra
         Me.RMinutes1.Name = "RMinutes1"
         Me.RMinutes1.SizeF = New System.Drawing.SizeF(88.0!, 15.0!)
         Me.RMinutes1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
-        '
-        'OleDbDataAdapter1
-        '
-        Me.OleDbDataAdapter1.SelectCommand = Me.OleDbCommand1
-        Me.OleDbDataAdapter1.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Days", New System.Data.Common.DataColumnMapping() {})})
-        '
-        'OleDbCommand1
-        '
-        Me.OleDbCommand1.CommandText = "SELECT * FROM Days"
-        Me.OleDbCommand1.Connection = Me.OleDbConnection1
-        '
-        'OleDbConnection1
-        '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DocumentElement"
         '
         'GroupHeader1
         '
@@ -727,7 +710,6 @@ Class rptPayrollDetailsMultiXtra
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.GroupHeader1, Me.GroupFooter1, Me.ReportHeader, Me.PageHeader, Me.ReportFooter, Me.PageFooter, Me.TopMarginBand1, Me.BottomMarginBand1})
         Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.Employee})
-        Me.DataAdapter = Me.OleDbDataAdapter1
         Me.Margins = New System.Drawing.Printing.Margins(25, 25, 17, 22)
         Me.PageHeight = 1099
         Me.PaperKind = System.Drawing.Printing.PaperKind.Custom
@@ -744,9 +726,6 @@ Class rptPayrollDetailsMultiXtra
     Friend WithEvents PunchType1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents RHours1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents RMinutes1 As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
     Friend WithEvents GroupHeader1 As DevExpress.XtraReports.UI.GroupHeaderBand
     Friend WithEvents GroupNameEmployee1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Text6 As DevExpress.XtraReports.UI.XRLabel

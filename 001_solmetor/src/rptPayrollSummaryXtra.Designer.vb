@@ -29,9 +29,6 @@ Partial Class rptPayrollSummaryXtra
         Me.VacTime1 = New DevExpress.XtraReports.UI.XRLabel
         Me.NonVacTime1 = New DevExpress.XtraReports.UI.XRLabel
         Me.Line1 = New DevExpress.XtraReports.UI.XRLine
-        Me.OleDbDataAdapter1 = New System.Data.OleDb.OleDbDataAdapter
-        Me.OleDbCommand1 = New System.Data.OleDb.OleDbCommand
-        Me.OleDbConnection1 = New System.Data.OleDb.OleDbConnection
         Me.ReportHeader = New DevExpress.XtraReports.UI.ReportHeaderBand
         Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand
         Me.FromDate1 = New DevExpress.XtraReports.UI.XRLabel
@@ -209,20 +206,6 @@ Partial Class rptPayrollSummaryXtra
         Me.Line1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 123.0!)
         Me.Line1.Name = "Line1"
         Me.Line1.SizeF = New System.Drawing.SizeF(800.0!, 2.0!)
-        '
-        'OleDbDataAdapter1
-        '
-        Me.OleDbDataAdapter1.SelectCommand = Me.OleDbCommand1
-        Me.OleDbDataAdapter1.TableMappings.AddRange(New System.Data.Common.DataTableMapping() {New System.Data.Common.DataTableMapping("Table", "Days", New System.Data.Common.DataColumnMapping() {})})
-        '
-        'OleDbCommand1
-        '
-        Me.OleDbCommand1.CommandText = "SELECT * FROM Days"
-        Me.OleDbCommand1.Connection = Me.OleDbConnection1
-        '
-        'OleDbConnection1
-        '
-        Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=DocumentElement"
         '
         'ReportHeader
         '
@@ -728,7 +711,6 @@ Partial Class rptPayrollSummaryXtra
         '
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail, Me.ReportHeader, Me.PageHeader, Me.ReportFooter, Me.PageFooter, Me.TopMarginBand1, Me.BottomMarginBand1, Me.GroupHeader1, Me.GroupFooter1})
         Me.CalculatedFields.AddRange(New DevExpress.XtraReports.UI.CalculatedField() {Me.Employee, Me.DBLPay, Me.TotPay15, Me.TotPay20, Me.TotPayGrand, Me.TotPayReg})
-        Me.DataAdapter = Me.OleDbDataAdapter1
         Me.Margins = New System.Drawing.Printing.Margins(25, 25, 17, 22)
         Me.PageHeight = 1099
         Me.PaperKind = System.Drawing.Printing.PaperKind.Custom
@@ -747,9 +729,6 @@ Partial Class rptPayrollSummaryXtra
     Friend WithEvents VacTime1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents NonVacTime1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Line1 As DevExpress.XtraReports.UI.XRLine
-    Friend WithEvents OleDbDataAdapter1 As System.Data.OleDb.OleDbDataAdapter
-    Friend WithEvents OleDbCommand1 As System.Data.OleDb.OleDbCommand
-    Friend WithEvents OleDbConnection1 As System.Data.OleDb.OleDbConnection
     Friend WithEvents ReportHeader As DevExpress.XtraReports.UI.ReportHeaderBand
     Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
     Friend WithEvents Text1 As DevExpress.XtraReports.UI.XRLabel

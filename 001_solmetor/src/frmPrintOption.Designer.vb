@@ -1,0 +1,50 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmPrintOption
+    Inherits frmPrintOptionMult
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblEmployee = New System.Windows.Forms.Label
+        Me.cboEmployee = New System.Windows.Forms.ComboBox
+        Me.Panel2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'lblEmployee
+        '
+        Me.lblEmployee.BackColor = System.Drawing.Color.Transparent
+        Me.lblEmployee.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEmployee.Location = New System.Drawing.Point(6, 55)
+        Me.lblEmployee.Name = "lblEmployee"
+        Me.lblEmployee.Size = New System.Drawing.Size(63, 19)
+        Me.lblEmployee.Text = "Employee"
+        Me.lblEmployee.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'cboEmployee
+        '
+        Me.cboEmployee.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.cboEmployee.Location = New System.Drawing.Point(75, 55)
+        Me.cboEmployee.Name = "cboEmployee"
+        Me.cboEmployee.Size = New System.Drawing.Size(292, 21)
+        Me.cboEmployee.TabIndex = 69
+        '
+        'frmPrintOption
+        '
+        Me.Panel2.Controls.Add(Me.lblEmployee)
+        Me.Panel2.Controls.Add(Me.cboEmployee)
+        Me.ClientSize = New System.Drawing.Size(380, 208)
+        Me.cmdAddPunch.Location = New System.Drawing.Point(12, 90)
+        Me.cmdCancel.Location = New System.Drawing.Point(228, 90)
+        Me.npEditTime.HeaderText = "Single Employee Payroll Detail"
+        Me.Name = "frmPrintOption"
+        Me.Text = "Single Employee Payroll Detail"
+        Me.Panel2.ResumeLayout(False)
+        Me.Panel2.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents lblEmployee As System.Windows.Forms.Label
+    Friend WithEvents cboEmployee As System.Windows.Forms.ComboBox
+End Class
