@@ -132,12 +132,12 @@ Partial Class frmEditTimes
         '
         'dtClockIn
         '
-        Me.dtClockIn.CustomFormat = "MM/dd/yyyy hh:mm:ss tt"
+        Me.dtClockIn.CustomFormat = "MM/dd/yyyy HH:mm:ss"
         Me.dtClockIn.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtClockIn.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtClockIn.Location = New System.Drawing.Point(110, 12)
         Me.dtClockIn.Name = "dtClockIn"
-        Me.dtClockIn.Size = New System.Drawing.Size(220, 23)
+        Me.dtClockIn.Size = New System.Drawing.Size(200, 23)
         Me.dtClockIn.TabIndex = 1
         '
         'lblClockOut
@@ -152,13 +152,13 @@ Partial Class frmEditTimes
         '
         'dtClockOut
         '
-        Me.dtClockOut.CustomFormat = "MM/dd/yyyy hh:mm:ss tt"
+        Me.dtClockOut.CustomFormat = "MM/dd/yyyy HH:mm:ss"
         Me.dtClockOut.Font = New System.Drawing.Font("Arial", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtClockOut.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtClockOut.Location = New System.Drawing.Point(110, 44)
         Me.dtClockOut.Name = "dtClockOut"
         Me.dtClockOut.ShowCheckBox = True
-        Me.dtClockOut.Size = New System.Drawing.Size(220, 23)
+        Me.dtClockOut.Size = New System.Drawing.Size(200, 23)
         Me.dtClockOut.TabIndex = 3
         '
         'cmdSave

@@ -91,6 +91,7 @@ Partial Class frmMainNew
         Me.RibbonControl.Location = New System.Drawing.Point(0, 0)
         Me.RibbonControl.MaxItemId = 20
         Me.RibbonControl.Name = "RibbonControl"
+        Me.RibbonControl.PageHeaderItemLinks.Add(Me.cmdHelp)
         Me.RibbonControl.PageHeaderItemLinks.Add(Me.cmdExit)
         Me.RibbonControl.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.rpEmployee})
         Me.RibbonControl.Size = New System.Drawing.Size(743, 147)

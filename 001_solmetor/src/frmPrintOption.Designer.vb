@@ -9,39 +9,36 @@ Partial Class frmPrintOption
     Private Sub InitializeComponent()
         Me.lblEmployee = New System.Windows.Forms.Label
         Me.cboEmployee = New System.Windows.Forms.ComboBox
-        Me.Panel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
         'lblEmployee
         '
         Me.lblEmployee.BackColor = System.Drawing.Color.Transparent
         Me.lblEmployee.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEmployee.Location = New System.Drawing.Point(6, 55)
+        Me.lblEmployee.Location = New System.Drawing.Point(Me.lblDates_0.Left, 12)
         Me.lblEmployee.Name = "lblEmployee"
-        Me.lblEmployee.Size = New System.Drawing.Size(63, 19)
+        Me.lblEmployee.Size = New System.Drawing.Size(Me.lblDates_0.Width, 21)
         Me.lblEmployee.Text = "Employee"
         Me.lblEmployee.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'cboEmployee
         '
         Me.cboEmployee.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboEmployee.Location = New System.Drawing.Point(75, 55)
+        Me.cboEmployee.Location = New System.Drawing.Point(Me.dtFrom.Left, 12)
         Me.cboEmployee.Name = "cboEmployee"
-        Me.cboEmployee.Size = New System.Drawing.Size(292, 21)
+        Me.cboEmployee.Size = New System.Drawing.Size(Me.dtTo.Right - Me.dtFrom.Left, 21)
         Me.cboEmployee.TabIndex = 69
         '
-        'frmPrintOption
+        'frmPrintOption: the employee row goes in the empty strip above the dates, lined up with
+        'them as the base form has laid them out.
         '
-        Me.Panel2.Controls.Add(Me.lblEmployee)
-        Me.Panel2.Controls.Add(Me.cboEmployee)
-        Me.ClientSize = New System.Drawing.Size(380, 208)
-        Me.cmdAddPunch.Location = New System.Drawing.Point(12, 90)
-        Me.cmdCancel.Location = New System.Drawing.Point(228, 90)
+        Me.Panel1.Controls.Add(Me.lblEmployee)
+        Me.Panel1.Controls.Add(Me.cboEmployee)
         Me.npEditTime.HeaderText = "Single Employee Payroll Detail"
         Me.Name = "frmPrintOption"
         Me.Text = "Single Employee Payroll Detail"
-        Me.Panel2.ResumeLayout(False)
-        Me.Panel2.PerformLayout()
+        Me.Panel1.ResumeLayout(False)
         Me.ResumeLayout(False)
 
     End Sub

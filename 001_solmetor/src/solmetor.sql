@@ -217,6 +217,12 @@ WHERE CompanyID = @CompanyID');
 INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_Check_412', '', 'SELECT 412 AS Version');
 INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_Check_413', '', 'SELECT 413 AS Version');
 
+-- The punches that Check Hours and Edit Employee Time list.
+INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_EmpTimeClock_Select_Week', '@EmailAddr,@BeginDate,@EndDate',
+'SELECT t.Clockin AS Clockin, t.ClockOut AS ClockOut FROM tblEmpTimeClock t INNER JOIN tblEmpEmployees e ON e.EmpID = t.EmpID WHERE e.EmailAddr = @EmailAddr AND t.Clockin >= @BeginDate AND t.Clockin < @EndDate ORDER BY t.Clockin');
+INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_EmpTimeClock_Select_Emp', '@EmpID',
+'SELECT PlaceHolder, Clockin AS Clockin, ClockOut AS ClockOut FROM tblEmpTimeClock WHERE EmpID = @EmpID ORDER BY Clockin DESC');
+
 -- Payroll procedures
 -- Used by the payroll reports (frmPrintOption, frmPrintOptionMult, frmPrintPayrollSum).
 -- One row per completed punch: N* its own minutes, R* after the company's rounding (seconds to the
