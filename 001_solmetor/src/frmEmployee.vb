@@ -200,7 +200,7 @@ Friend Class frmEmployee
             .RegRate = txtOtherRegRate.Value
             .OTRate = txtOTRate.Value
             .PhoneNumber = txtEmployeeHome.Text
-            .SupervisorID = cboSupervisor.Rows(i).Cells(1).Text
+            .SupervisorID = cboSupervisor.SelectedRow.Cells(1).Text
             .IsSup = chkIsSuper.Checked
             If bIsAdmin = True Then
                 .IsPrimaryContact = True

@@ -151,8 +151,8 @@ Namespace PureComponents.NicePanel
         Public Property HeaderStyle As New PanelHeaderStyle
     End Class
 
-    ''' <summary>Draws HeaderText in a band at the top (in the header style's colours and font); the
-    ''' band is kept out of the docking area through Padding.</summary>
+    ''' <summary>Draws HeaderText in a band at the top, in the header style's colours and font (the
+    ''' designers place a transparent spacer panel over it).</summary>
     Public Class NicePanel
         Inherits Panel
 
@@ -161,7 +161,6 @@ Namespace PureComponents.NicePanel
 
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw, True)
-            UpdateHeader()
         End Sub
 
         Public Property CollapseButton As Boolean
@@ -181,7 +180,7 @@ Namespace PureComponents.NicePanel
             End Get
             Set(value As String)
                 _headerText = value
-                UpdateHeader()
+                Invalidate(True)
             End Set
         End Property
 
@@ -191,7 +190,7 @@ Namespace PureComponents.NicePanel
             End Get
             Set(value As PanelStyle)
                 _style = value
-                UpdateHeader()
+                Invalidate(True)
             End Set
         End Property
 
@@ -206,11 +205,6 @@ Namespace PureComponents.NicePanel
                 Return Math.Max(CInt(_style.HeaderStyle.Size), HeaderFont.Height + 4)
             End Get
         End Property
-
-        Private Sub UpdateHeader()
-            Padding = New Padding(0, HeaderHeight, 0, 0)
-            Invalidate()
-        End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
