@@ -254,9 +254,9 @@ FROM (SELECT p.*,
 -- EmpID; RegTime (TransTypeID 0) and the PTO (2), Sick (1), Vac (3), NonVac (4) hours are each
 -- employee's totals over the range. A negative punch fails the call (json() of plain text), so the
 -- reports take their error path. The AutoLunch variants take AutoDeductMin off work punches longer
--- than AutoAfterHours; the _Single variants report @EmpID only.
+-- than AutoAfterHours; the _Single variants report @EmpID only. All four share one body.
 INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_Emp_Payroll_Process_All', '@BeginDate,@EndDate', '
-SELECT json(''negative time entry '' || EmpID) FROM vwEmpPayrollPunch WHERE NTotalMinutes < 0 AND date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate);
+SELECT json(''negative time entry '' || EmpID) FROM vwEmpPayrollPunch WHERE NTotalMinutes < 0 AND date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate) AND (@EmpID IS NULL OR EmpID = @EmpID);
 SELECT EmpID, TransTypeID, LastName, FirstName, Display, DateIn, TimeIn, RTimeIn, DateOut, TimeOut, RTimeOut, MinuteIn, MinuteOut,
  NTotalMinutes / 60 AS NHours, NTotalMinutes % 60 AS NMinutes, NTotalMinutes, RTot / 60 AS RHours, RTot % 60 AS RMinutes, RTot AS RTotalMinutes,
  ROUND(SUM(CASE TransTypeID WHEN 0 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS RegTime, 0.0 AS OneFiveOTTime, 0.0 AS TWOOTime,
@@ -265,41 +265,9 @@ SELECT EmpID, TransTypeID, LastName, FirstName, Display, DateIn, TimeIn, RTimeIn
  ROUND(SUM(CASE TransTypeID WHEN 3 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS VacTime,
  ROUND(SUM(CASE TransTypeID WHEN 4 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS NonVacTime,
  Rounding, OTSettings, '''' AS FromDate, '''' AS ToDate, date(''now'', ''localtime'') AS DateRun, RegRate, OTRate
-FROM (SELECT *, RTotalMinutes AS RTot FROM vwEmpPayrollPunch WHERE date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate))
+FROM (SELECT *, RTotalMinutes AS RTot FROM vwEmpPayrollPunch WHERE date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate) AND (@EmpID IS NULL OR EmpID = @EmpID))
 WINDOW w AS (PARTITION BY EmpID) ORDER BY EmpID, ClockIn');
-INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_Emp_Payroll_Process_All_AutoLunch', '@BeginDate,@EndDate', '
-SELECT json(''negative time entry '' || EmpID) FROM vwEmpPayrollPunch WHERE NTotalMinutes < 0 AND date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate);
-SELECT EmpID, TransTypeID, LastName, FirstName, Display, DateIn, TimeIn, RTimeIn, DateOut, TimeOut, RTimeOut, MinuteIn, MinuteOut,
- NTotalMinutes / 60 AS NHours, NTotalMinutes % 60 AS NMinutes, NTotalMinutes, RTot / 60 AS RHours, RTot % 60 AS RMinutes, RTot AS RTotalMinutes,
- ROUND(SUM(CASE TransTypeID WHEN 0 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS RegTime, 0.0 AS OneFiveOTTime, 0.0 AS TWOOTime,
- ROUND(SUM(CASE TransTypeID WHEN 2 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS PTOTime,
- ROUND(SUM(CASE TransTypeID WHEN 1 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS SickTime,
- ROUND(SUM(CASE TransTypeID WHEN 3 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS VacTime,
- ROUND(SUM(CASE TransTypeID WHEN 4 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS NonVacTime,
- Rounding, OTSettings, '''' AS FromDate, '''' AS ToDate, date(''now'', ''localtime'') AS DateRun, RegRate, OTRate
-FROM (SELECT *, RTotalMinutes - LunchMinutes AS RTot FROM vwEmpPayrollPunch WHERE date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate))
-WINDOW w AS (PARTITION BY EmpID) ORDER BY EmpID, ClockIn');
-INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_Emp_Payroll_Process_Single', '@EmpID,@BeginDate,@EndDate', '
-SELECT json(''negative time entry '' || EmpID) FROM vwEmpPayrollPunch WHERE NTotalMinutes < 0 AND date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate) AND EmpID = @EmpID;
-SELECT EmpID, TransTypeID, LastName, FirstName, Display, DateIn, TimeIn, RTimeIn, DateOut, TimeOut, RTimeOut, MinuteIn, MinuteOut,
- NTotalMinutes / 60 AS NHours, NTotalMinutes % 60 AS NMinutes, NTotalMinutes, RTot / 60 AS RHours, RTot % 60 AS RMinutes, RTot AS RTotalMinutes,
- ROUND(SUM(CASE TransTypeID WHEN 0 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS RegTime, 0.0 AS OneFiveOTTime, 0.0 AS TWOOTime,
- ROUND(SUM(CASE TransTypeID WHEN 2 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS PTOTime,
- ROUND(SUM(CASE TransTypeID WHEN 1 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS SickTime,
- ROUND(SUM(CASE TransTypeID WHEN 3 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS VacTime,
- ROUND(SUM(CASE TransTypeID WHEN 4 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS NonVacTime,
- Rounding, OTSettings, '''' AS FromDate, '''' AS ToDate, date(''now'', ''localtime'') AS DateRun, RegRate, OTRate
-FROM (SELECT *, RTotalMinutes AS RTot FROM vwEmpPayrollPunch WHERE date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate) AND EmpID = @EmpID)
-WINDOW w AS (PARTITION BY EmpID) ORDER BY EmpID, ClockIn');
-INSERT INTO VistaProcedures (Name, Params, Body) VALUES ('sp_Emp_Payroll_Process_Single_AutoLunch', '@EmpID,@BeginDate,@EndDate', '
-SELECT json(''negative time entry '' || EmpID) FROM vwEmpPayrollPunch WHERE NTotalMinutes < 0 AND date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate) AND EmpID = @EmpID;
-SELECT EmpID, TransTypeID, LastName, FirstName, Display, DateIn, TimeIn, RTimeIn, DateOut, TimeOut, RTimeOut, MinuteIn, MinuteOut,
- NTotalMinutes / 60 AS NHours, NTotalMinutes % 60 AS NMinutes, NTotalMinutes, RTot / 60 AS RHours, RTot % 60 AS RMinutes, RTot AS RTotalMinutes,
- ROUND(SUM(CASE TransTypeID WHEN 0 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS RegTime, 0.0 AS OneFiveOTTime, 0.0 AS TWOOTime,
- ROUND(SUM(CASE TransTypeID WHEN 2 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS PTOTime,
- ROUND(SUM(CASE TransTypeID WHEN 1 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS SickTime,
- ROUND(SUM(CASE TransTypeID WHEN 3 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS VacTime,
- ROUND(SUM(CASE TransTypeID WHEN 4 THEN RTot ELSE 0 END) OVER w / 60.0, 2) AS NonVacTime,
- Rounding, OTSettings, '''' AS FromDate, '''' AS ToDate, date(''now'', ''localtime'') AS DateRun, RegRate, OTRate
-FROM (SELECT *, RTotalMinutes - LunchMinutes AS RTot FROM vwEmpPayrollPunch WHERE date(ClockIn) BETWEEN date(@BeginDate) AND date(@EndDate) AND EmpID = @EmpID)
-WINDOW w AS (PARTITION BY EmpID) ORDER BY EmpID, ClockIn');
+INSERT INTO VistaProcedures (Name, Params, Body)
+SELECT Name || '_AutoLunch', Params, replace(Body, 'RTotalMinutes AS RTot', 'RTotalMinutes - LunchMinutes AS RTot') FROM VistaProcedures WHERE Name = 'sp_Emp_Payroll_Process_All';
+INSERT INTO VistaProcedures (Name, Params, Body)
+SELECT replace(Name, '_All', '_Single'), '@EmpID,' || Params, Body FROM VistaProcedures WHERE Name LIKE 'sp_Emp_Payroll_Process_All%';
