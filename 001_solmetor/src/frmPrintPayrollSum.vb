@@ -132,6 +132,13 @@ Friend Class frmPrintPayrollSum
 
         csSQL.ExecuteSelectSQL()
 
+        ' A failed call (normally a negative time entry) is handled as the detail reports do.
+        If csSQL.ErrorReturn <> "" Then
+            MessageBox.Show("PRIREVEL Time Clock is unable to process your payroll report for the period selected. This is normally due to an invalid time entry, please review all your employee time entries and verify they are valid. Specifically this is normally due to a NEGETIVE time entry.", "Unable to process payroll", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Call New frmEditTimes().ShowDialog()
+            Exit Sub
+        End If
+
         ' With no rows the table gets no columns at all, and the preview still opens with it.
         If csSQL.DataOut.Rows.Count >= 1 Then
 

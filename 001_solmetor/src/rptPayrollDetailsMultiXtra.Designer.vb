@@ -103,7 +103,7 @@ Class rptPayrollDetailsMultiXtra
         Me.TimeIn1.BackColor = System.Drawing.Color.White
         Me.TimeIn1.BorderColor = System.Drawing.Color.Black
         Me.TimeIn1.CanGrow = False
-        Me.TimeIn1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Days.TimeIn")})
+        Me.TimeIn1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Days.TimeIn", "{0:t}")})
         Me.TimeIn1.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.TimeIn1.ForeColor = System.Drawing.Color.Black
         Me.TimeIn1.LocationFloat = New DevExpress.Utils.PointFloat(191.0!, 0.0!)
@@ -129,7 +129,7 @@ Class rptPayrollDetailsMultiXtra
         Me.TimeOut1.BackColor = System.Drawing.Color.White
         Me.TimeOut1.BorderColor = System.Drawing.Color.Black
         Me.TimeOut1.CanGrow = False
-        Me.TimeOut1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Days.TimeOut")})
+        Me.TimeOut1.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Days.TimeOut", "{0:t}")})
         Me.TimeOut1.Font = New System.Drawing.Font("Arial", 10.0!)
         Me.TimeOut1.ForeColor = System.Drawing.Color.Black
         Me.TimeOut1.LocationFloat = New DevExpress.Utils.PointFloat(375.0!, 0.0!)

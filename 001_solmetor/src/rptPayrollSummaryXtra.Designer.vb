@@ -336,7 +336,7 @@ Partial Class rptPayrollSummaryXtra
         Me.Text5.LocationFloat = New DevExpress.Utils.PointFloat(458.0!, 141.0!)
         Me.Text5.Name = "Text5"
         Me.Text5.SizeF = New System.Drawing.SizeF(65.0!, 15.0!)
-        Me.Text5.Text = "SickTime"
+        Me.Text5.Text = "PTOTime"
         Me.Text5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
         'Text6
@@ -349,7 +349,7 @@ Partial Class rptPayrollSummaryXtra
         Me.Text6.LocationFloat = New DevExpress.Utils.PointFloat(541.0!, 141.0!)
         Me.Text6.Name = "Text6"
         Me.Text6.SizeF = New System.Drawing.SizeF(65.0!, 15.0!)
-        Me.Text6.Text = "PTOTime"
+        Me.Text6.Text = "SickTime"
         Me.Text6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
         'Text7

@@ -214,13 +214,17 @@ Public Class AdminTests
     Public Sub SystemOptions()
         Ui(Sub()
             Dim main As solmetor.frmMainNew = Admin()
-            Dim procedures As String = Scalar("Select Count(*) From VistaProcedures")
+            Dim payroll As String = "Select group_concat(Body) From VistaProcedures Where Name Like 'sp_Emp_Payroll%'"
+            Dim procedures As String = Scalar(payroll), optimized As String = ""
             Dim tabs As String = ""
             OnForm(Of solmetor.frmOptions)(Sub(o)
                 For Each item As String In {"Payroll Options", "System Options"}
                     o.ueNavigation.Controls.OfType(Of Button)().First(Function(b) b.Text = item).PerformClick()
                     tabs &= String.Join(",", {"Company Information", "Payroll Options", "Employee Options", "System Options"}.Where(Function(k) o.utOptions.Tabs(k).Visible)) & ";"
                 Next
+                o.cmdOptimizeDatabase.PerformClick()
+                optimized = Scalar(payroll)
+                System.IO.File.WriteAllText(DataFolder & "UpdateReportingNew.txt", "INSERT INTO VistaProcedures (Name, Body) VALUES ('sp_Emp_Payroll_Process_All', 'SELECT 1')")
                 o.cmdOptimizeDatabase.PerformClick()
                 o.cmdSaveExit.PerformClick()
                 o.txtCompanyName.Text = "Acme"
@@ -229,8 +233,9 @@ Public Class AdminTests
             End Sub)
             Ribbon(main.cmdSystemOptions)
             Assert.Equal("Payroll Options;System Options;", tabs)
-            Assert.Equal({"Update Complete", "Please enter your company name."}, Seen.Skip(2))
-            Assert.Equal(procedures, Scalar("Select Count(*) From VistaProcedures"))
+            Assert.Equal({"Update Complete", "Update Complete", "Please enter your company name."}, Seen.Skip(2))
+            Assert.Equal(procedures, optimized)
+            Assert.Equal("SELECT 1", Scalar(payroll))
             Dim s As New solmetor.csSystemSettings()
             Assert.Equal("Acme|Springfield|password", s.CompanyName & "|" & s.City & "|" & s.AdminPassword)
             main.Dispose()
@@ -318,14 +323,13 @@ Public Class AdminTests
             Admin(main)
             Dim checked As Boolean
             OnForm(Of solmetor.frmEmployee)(Sub(e)
-                e.chkIsSuper.Checked = False
+                Click(e.chkIsSuper)
                 checked = e.chkIsSuper.Checked
                 e.cmdSaveExit.PerformClick()
             End Sub)
             Click(Ctl(Of UltraGrid)(main, "lstEmployees"), "OnDoubleClick")
-            Assert.Equal("", String.Join("#", Seen))
             Assert.True(checked)
-            Assert.Equal({"You can't disable the account admin as a supervisor.", "Employee Information has been Updated."}, Seen.Skip(1))
+            Assert.Equal({"You can't disable the account admin as a supervisor.", "Employee Information has been Updated."}, Seen.Skip(2))
             Assert.Equal("True", Emp("IsSup", "Admin"))
             main.Dispose()
         End Sub)
@@ -378,20 +382,6 @@ Public Class AdminTests
             Ribbon(main.cmdSystemOptions)
             Assert.Equal("Monday 08 30 PM 6 Min Yes 6 30 True True True True True True", loaded)
             Assert.True(main.UsePin)
-            main.Dispose()
-        End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub OptimizeRunsTheScriptWhenPresent()
-        Ui(Sub()
-            System.IO.File.WriteAllText(DataFolder & "UpdateReportingNew.txt", "INSERT INTO VistaProcedures (Name, Body) VALUES ('sp_Emp_Payroll_Process_All', 'SELECT 1')")
-            Dim main As solmetor.frmMainNew = Admin()
-            OnForm(Of solmetor.frmOptions)(Sub(o) o.cmdOptimizeDatabase.PerformClick())
-            Ribbon(main.cmdSystemOptions)
-            Assert.Equal("", String.Join("#", Seen))
-            Assert.Equal("Update Complete", Seen.Last())
-            Assert.Equal("SELECT 1", Scalar("Select group_concat(Body) From VistaProcedures Where Name Like 'sp_Emp_Payroll%'"))
             main.Dispose()
         End Sub)
     End Sub

@@ -30,15 +30,16 @@ Public Class MainWindowTests
 
     ''' <summary>Works the next dialog (a T) from inside its own modal loop, so its message boxes are answered too; the act must close it with the dialog's own buttons.</summary>
     Private Shared Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
-        Answer(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                          Try
-                                                              act(DirectCast(f, T))
-                                                              If f.Visible AndAlso f.DialogResult = DialogResult.None Then Throw New Exception(f.Text & " stayed open.")
-                                                          Catch ex As Exception
-                                                              Failure = ex
-                                                              f.Close()
-                                                          End Try
-                                                      End Sub)))
+        Answer(Sub(f) f.BeginInvoke(New MethodInvoker(
+            Sub()
+                Try
+                    act(DirectCast(f, T))
+                    If f.Visible AndAlso f.DialogResult = DialogResult.None Then Throw New Exception(f.Text & " stayed open.")
+                Catch ex As Exception
+                    Failure = ex
+                    f.Close()
+                End Try
+            End Sub)))
     End Sub
 
     ''' <summary>Types the text into the box and presses Enter.</summary>
@@ -53,12 +54,11 @@ Public Class MainWindowTests
         DirectCast(f, solmetor.frmPin).cmdOK.PerformClick()
     End Sub
 
-    Private Shared Function Punch(ByVal emp As Long, ByVal clockIn As Date, Optional ByVal clockOut As Date = Nothing) As Long
+    Private Shared Sub Punch(ByVal emp As Long, ByVal clockIn As Date, Optional ByVal clockOut As Date = Nothing)
         Dim p As New EmpTimeClock.csEmpTimeClock With {.EmpID = emp, .Clockin = clockIn, .ClockOut = clockOut}
         If clockOut = Nothing Then p.InsertEmpTimeClockClockIn() Else p.InsertEmpTimeClock()
         Assert.Equal("", p.ErrorReturn)
-        Return p.PlaceHolder
-    End Function
+    End Sub
 
     Private Shared Function AddEmp(ByVal first As String, ByVal password As String) As Long
         Dim e As New Employee.csEmployee With {.Firstname = first, .Lastname = "Lee", .EmailAddr = first, .EmpPassword = password, .Active = True}
@@ -84,25 +84,6 @@ Public Class MainWindowTests
                Assert.StartsWith("Account Admin was Clocked OUT at", Seen.Last())
                Assert.Equal(Color.Red, Ctl(Of UltraGrid)(main, "lstEmployees").Rows(0).Cells(1).Appearance.BackColor)
                Assert.Equal("0", Scalar("Select Count(*) From tblEmpTimeClock Where ClockOut Is Null"))
-               main.Dispose()
-           End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub StartsWithTheCompanyTheTimeAndTheUserNameScreen()
-        Scalar("Update tblEmpCompanies Set CompanyName = 'Acme Tools', ScreenOpt = 0")
-        Ui(Sub()
-               Dim main As solmetor.frmMainNew = Started()
-               Assert.Equal("PRIREVEL Time Clock - Acme Tools (Company ID:1000) Version: 4.18", main.Text)
-               Assert.True(main.pnMainSSN.Visible)
-               Assert.False(main.pnMainList.Visible)
-               Assert.Equal(Today.ToShortDateString, main.lblDateTime.Text)
-               Dim shown As String = main.lblTime.Text
-               For i As Integer = 1 To 12
-                   Pump()
-               Next
-               Assert.NotEqual(shown, main.lblTime.Text)
-               Assert.InRange(DateDiff(DateInterval.Second, CDate(main.lblTime.Text), TimeOfDay), 0, 2)
                main.Dispose()
            End Sub)
     End Sub
@@ -156,18 +137,20 @@ Public Class MainWindowTests
         Ui(Sub()
                Dim main As solmetor.frmMainNew = Started()
                Dim hours As String = "", total As String = ""
-               OnForm(Of solmetor.frmSSN)(Sub(s)
-                                              s.txtSSN.Text = "admin"
-                                              s.txtPassword.Text = "wrong"
-                                              s.cmdOK.PerformClick()
-                                              OnForm(Of solmetor.frmEmpCheck)(Sub(c)
-                                                                                  hours = String.Join(",", DirectCast(c.lstHours.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Hours").ToString()))
-                                                                                  total = c.lblName.Text & "|" & c.lblTotal.Text
-                                                                                  c.cmdCancel.PerformClick()
-                                                                              End Sub)
-                                              s.txtPassword.Text = "password"
-                                              s.cmdOK.PerformClick()
-                                          End Sub)
+               OnForm(Of solmetor.frmSSN)(
+                   Sub(s)
+                       s.txtSSN.Text = "admin"
+                       s.txtPassword.Text = "wrong"
+                       s.cmdOK.PerformClick()
+                       OnForm(Of solmetor.frmEmpCheck)(
+                           Sub(c)
+                               hours = String.Join(",", DirectCast(c.lstHours.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Hours").ToString()))
+                               total = c.lblName.Text & "|" & c.lblTotal.Text
+                               c.cmdCancel.PerformClick()
+                           End Sub)
+                       s.txtPassword.Text = "password"
+                       s.cmdOK.PerformClick()
+                   End Sub)
                Ribbon(main.cmdCheckHours)
                Assert.Contains("Employee not found please try again.", Seen)
                Assert.Equal("2.5", hours)
@@ -218,12 +201,13 @@ Public Class MainWindowTests
         Ui(Sub()
                Dim main As solmetor.frmMainNew = Started()
                Dim shown As String = ""
-               OnForm(Of solmetor.frmAcctNotify)(Sub(n)
-                                                     shown = n.lblMessage.Text & "|" & n.cmdCancel.Text
-                                                     n.txtUserName.Text = "boss@acme.example"
-                                                     n.cmdOK.PerformClick()
-                                                     n.cmdCancel.PerformClick()
-                                                 End Sub)
+               OnForm(Of solmetor.frmAcctNotify)(
+                   Sub(n)
+                       shown = n.lblMessage.Text & "|" & n.cmdCancel.Text
+                       n.txtUserName.Text = "boss@acme.example"
+                       n.cmdOK.PerformClick()
+                       n.cmdCancel.PerformClick()
+                   End Sub)
                Ribbon(main.cmdUpgrade)
                Assert.StartsWith("Thank you for using the PRIREVEL Time Clock Free Edition, this version allows you to manage up to 3 active employees.", shown)
                Assert.EndsWith("|Continue", shown)

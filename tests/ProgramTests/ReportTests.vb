@@ -1,20 +1,24 @@
+Imports System.Text.RegularExpressions
+
 ''' <summary>
 ''' The report jobs: the Reports group of frmMainNew once administration is activated, run on a small
-''' set of punches whose figures were checked by hand, read from the preview's text.
+''' set of punches whose figures were checked by hand, read from the preview's text (spaces squashed).
 ''' </summary>
 <Collection("Program")>
 Public Class ReportTests
 
     Private Shared Failure As Exception
+    Private Shared Report As String
 
     Public Sub New()
         FreshData()
         Failure = Nothing
+        Report = Nothing
     End Sub
 
     ''' <summary>
-    ''' The company on 15-minute rounding, weeks from Monday, the given overtime option; Smith (15 / 22.5)
-    ''' and Doe (20 / 30) with punches from 12/08/2026 to 12/15/2026, one before it and one open.
+    ''' The company on 15-minute rounding, weeks from Monday, the given overtime option; Smith (rates
+    ''' 15 / 22.5) and Doe (20 / 30) with punches from 12/08/2026 to 12/15/2026, one before and one open.
     ''' </summary>
     Private Shared Sub Punches(ByVal otOption As Integer, Optional ByVal autoLunch As Integer = 0)
         Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set PRounding = 6, WkBeginDay = 'Monday', AutoAfterHours = 6, AutoDeductMin = 30, OTOption = " & otOption & ", AutoLunch = " & autoLunch)
@@ -37,36 +41,146 @@ Public Class ReportTests
         Next
     End Sub
 
-    ''' <summary>Sets the form's range to 12/08/2026 - 12/15/2026, clicks Run Report and gives the text of the preview it opened (Nothing if none).</summary>
+    ''' <summary>Sets the report form's range, clicks Run Report and gives the text of the preview it opened (Nothing if none).</summary>
     Private Shared Function Run(ByVal f As Form, Optional ByVal dateFrom As Date = #12/8/2026#, Optional ByVal dateTo As Date = #12/15/2026#) As String
-        If Not f.Visible Then f.Show()
+        Dim own As Boolean = Not f.Visible
+        If own Then f.Show()
         Pump()
         Ctl(Of DateTimePicker)(f, "dtFrom").Value = dateFrom
         Ctl(Of DateTimePicker)(f, "dtTo").Value = dateTo
         Ctl(Of Button)(f, "cmdAddPunch").PerformClick()
         Pump()
         Dim previews As List(Of solmetor.frmPrintPreview) = Application.OpenForms.OfType(Of solmetor.frmPrintPreview)().ToList()
-        Dim text As String = If(previews.Count = 0, Nothing, previews(0).txtReport.Text)
+        Dim report As String = If(previews.Count = 0, Nothing, Regex.Replace(previews(0).txtReport.Text, "\s+", " "))
         previews.ForEach(Sub(p) p.Dispose())
-        Return text
+        If own Then f.Dispose()
+        Return report
     End Function
 
+    ''' <summary>
+    ''' Runs a report from the main window as a user does: Reports hidden until administration is
+    ''' activated, then the ribbon item's dialog (T) with its employee chosen, if any, and Run Report.
+    ''' </summary>
+    Private Shared Sub FromRibbon(Of T As Form)(ByVal item As Func(Of solmetor.frmMainNew, DevExpress.XtraBars.BarItem), Optional ByVal employee As String = Nothing)
+        Dim main As New solmetor.frmMainNew()
+        main.Show()
+        Pump()
+        Assert.False(main.rpgReports.Visible)
+        Ribbon(main.cmdAdmin)
+        Assert.True(main.rpgReports.Visible)
+        Answer(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
+                                                          Try
+                                                              If employee IsNot Nothing Then DirectCast(f, solmetor.frmPrintOption).cboEmployee.Text = employee
+                                                              Report = Run(DirectCast(f, T))
+                                                          Catch ex As Exception
+                                                              Failure = ex
+                                                          End Try
+                                                          f.Close()
+                                                      End Sub)))
+        Ribbon(item(main))
+        main.Dispose()
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
+        Assert.NotNull(Report)
+    End Sub
+
+    Private Shared Sub Ribbon(ByVal item As DevExpress.XtraBars.BarItem)
+        DirectCast(GetType(DevExpress.XtraBars.BarItem).GetField("views", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(item)(0), Button).PerformClick()
+        Pump()
+    End Sub
+
     <Fact>
-    Public Sub Explore()
+    Public Sub SingleEmployee()
         Ui(Sub()
                Punches(1)
-               IO.File.WriteAllText("/tmp/rep5out/emptymult.txt", If(Run(New solmetor.frmPrintOptionMult(), #12/8/2026#, #12/6/2026#), "NOTHING"))
-               IO.File.WriteAllText("/tmp/rep5out/emptysum.txt", If(Run(New solmetor.frmPrintPayrollSum(), #12/8/2026#, #12/6/2026#), "NOTHING"))
-               Dim t As New EmpTimeClock.csEmpTimeClock With {.EmpID = 973, .Clockin = #12/11/2026 5:00:00 PM#, .ClockOut = #12/11/2026 9:00:00 AM#}
+               FromRibbon(Of solmetor.frmPrintOption)(Function(m) m.cmdSingleEmployee, "Smith, John")
+               Assert.DoesNotContain("Doe", Report)
+               Assert.Contains(" Smith, John Reg Time 51 PTO Time 2 Non-Vac Time 0 OT 1.5x 12.75 Sick Time 4 OT 2.0x 0 Vac Time 0 ", Report)
+               ' Punch times as clocked; hours and minutes after 15-minute rounding (08:00 - 17:00).
+               Assert.Contains(" 12/8/2026 8:07 AM 12/8/2026 4:52 PM 9 0 12/9/2026 8:00 AM 12/9/2026 6:30 PM 10 30 ", Report)
+               Assert.Contains(" 12/12/2026 10:00 PM 12/13/2026 6:00 AM 8 0 ", Report)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MultiEmployee()
+        Ui(Sub()
+               Punches(2)
+               FromRibbon(Of solmetor.frmPrintOptionMult)(Function(m) m.cmdMultiEmployee)
+               ' Grouped by name, each with its split by the day (8 hours regular, then 1.5x up to 12, then 2x).
+               Assert.Matches(" Doe, Jane Reg Time 20 PTO Time 0 Non-Vac Time 4 OT 1.5x 2 Sick Time 0 OT 2.0x 0 Vac Time 8 [^-]* -+ Smith, John Reg Time 50 PTO Time 2 Non-Vac Time 0 OT 1.5x 12.5 Sick Time 4 OT 2.0x 1.25 Vac Time 0 ", Report)
+               ' Doe's punch before the range and her open punch are left out.
+               Assert.Contains(" PunchType 12/8/2026 9:00 AM 12/8/2026 5:00 PM 8 0 12/9/2026 9:00 AM 12/9/2026 7:00 PM 10 0 12/14/2026 9:00 AM 12/14/2026 1:00 PM 4 0 --", Report)
+               Assert.Contains("OT Settings OT Caclulated at 1.5x for over 8 Hours a a day and 2.0x over 12 hours a day", Report)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PayrollTotals()
+        Ui(Sub()
+               Punches(1)
+               FromRibbon(Of solmetor.frmPrintPayrollSum)(Function(m) m.cmdPayrollTotals)
+               Assert.Contains(" Employee Reg Pay 1.5x Pay 2x Pay PTOTime SickTime Vac Time Non Vac ", Report)
+               Assert.Contains(" Doe, Jane 22 0 0 0 0 8 4 Reg Time OT Time 1.5 OT Time 2.0 Total Hours 22 0 0 Pay Rate $20.00 $30.00 $40.00 ", Report)
+               Assert.Contains(" Employee Earnings $440.00 $0.00 $0.00 $440.00 ", Report)
+               Assert.Contains(" Smith, John 51 12.75 0 2 4 0 0 ", Report)
+               Assert.Contains(" Employee Earnings $765.00 $286.88 $0.00 $1,051.88 ", Report)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PayrollTotalsByTheDay()
+        Ui(Sub()
+               Punches(2)
+               Dim report As String = Run(New solmetor.frmPrintPayrollSum())
+               Assert.Contains(" Doe, Jane 20 2 0 ", report)
+               Assert.Contains(" Employee Earnings $400.00 $60.00 $0.00 $460.00 ", report)
+               Assert.Contains(" Smith, John 50 12.5 1.25 ", report)
+               Assert.Contains(" Employee Earnings $750.00 $281.25 $37.50 $1,068.75 ", report)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NoOvertimeAutoLunchAndRounding()
+        Ui(Sub()
+               Punches(0)
+               Dim report As String = Run(New solmetor.frmPrintOptionMult())
+               Assert.Contains(" Doe, Jane Reg Time 10 PTO Time 0 Non-Vac Time 4 OT 1.5x 0 ", report)
+               Assert.Contains(" Smith, John Reg Time 57.75 PTO Time 2 Non-Vac Time 0 OT 1.5x 0 ", report)
+               ' Work punches over 6 hours lose 30 minutes: Doe's one, six of Smith's.
+               Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set AutoLunch = 1")
+               report = Run(New solmetor.frmPrintOptionMult())
+               Assert.Contains(" Doe, Jane Reg Time 9.5 ", report)
+               Assert.Contains(" Smith, John Reg Time 54.75 ", report)
+               Assert.Contains(" 12/8/2026 8:07 AM 12/8/2026 4:52 PM 8 30 ", report)
+               ' No rounding: 08:07:10 - 16:52:40 counts from 08:07 to 16:53.
+               Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set AutoLunch = 0, PRounding = 0")
+               report = Run(New solmetor.frmPrintOptionMult())
+               Assert.Contains(" 12/8/2026 8:07 AM 12/8/2026 4:52 PM 8 46 ", report)
+               Assert.Contains(" Rounding No Rounding ", report)
+           End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FailedCallAndEmptyRange()
+        Ui(Sub()
+               Punches(1)
+               ' A range with no punches opens an empty preview.
+               For Each f As Form In {New solmetor.frmPrintOptionMult(), New solmetor.frmPrintPayrollSum()}
+                   Dim report As String = Run(f, #12/16/2026#, #12/22/2026#)
+                   Assert.Contains(" OT Settings ", report)
+                   Assert.DoesNotContain("Smith", report)
+               Next
+               ' A negative punch makes the procedure fail: its message, then the time editor, no preview.
+               Dim t As New EmpTimeClock.csEmpTimeClock With {.EmpID = CLng(Scalar("Select EmpID From tblEmpEmployees Where Lastname = 'Doe'")), .Clockin = #12/11/2026 5:00:00 PM#, .ClockOut = #12/11/2026 9:00:00 AM#}
                t.InsertEmpTimeClock()
-               Answer(DialogResult.OK)
-               Answer(Sub(f) f.Close())
-               IO.File.WriteAllText("/tmp/rep5out/negmult.txt", If(Run(New solmetor.frmPrintOptionMult()), "NOTHING") & String.Join("|", Seen))
-               Try
-                   IO.File.WriteAllText("/tmp/rep5out/negsum.txt", If(Run(New solmetor.frmPrintPayrollSum()), "NOTHING") & String.Join("|", Seen))
-               Catch ex As Exception
-                   IO.File.WriteAllText("/tmp/rep5out/negsum.txt", ex.ToString())
-               End Try
+               For Each f As Form In {New solmetor.frmPrintOptionMult(), New solmetor.frmPrintPayrollSum()}
+                   Seen.Clear()
+                   Answer(DialogResult.OK)
+                   Answer(Sub(d) d.Close())
+                   Assert.Null(Run(f))
+                   Assert.StartsWith("PRIREVEL Time Clock is unable to process your payroll report", Seen(0))
+                   Assert.Equal("Edit Employee Time", Seen(1))
+               Next
            End Sub)
     End Sub
 End Class

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The first run's Create Account, and the files the start rests on: the licence state (ckzinfo.txt)
+''' The first run's Create Account, the next start, and the files the start rests on: the licence state (ckzinfo.txt)
 ''' and the company id (SolmeTor.txt).
 ''' </summary>
 <Collection("Program")>
@@ -44,6 +44,28 @@ Public Class StartTests
                Assert.Equal("PRIREVEL Time Clock - Acme Tools (Company ID:1000) Version: 4.18", solmetor.frmMainNew.GlobalForm.Text)
                solmetor.frmMainNew.GlobalForm.Dispose()
                solmetor.My.MyProject.Forms.frmMain.Dispose()
+           End Sub)
+    End Sub
+
+    ''' <summary>The next start: the company in the title, the date and time ticking, the user-name screen as ScreenOpt 0 says.</summary>
+    <Fact>
+    Public Sub StartsWithTheCompanyTheTimeAndTheUserNameScreen()
+        Scalar("Update tblEmpCompanies Set CompanyName = 'Acme Tools', ScreenOpt = 0")
+        Ui(Sub()
+               Dim main As New solmetor.frmMainNew()
+               main.Show()
+               Pump()
+               Assert.Equal("PRIREVEL Time Clock - Acme Tools (Company ID:1000) Version: 4.18", main.Text)
+               Assert.True(main.pnMainSSN.Visible)
+               Assert.False(main.pnMainList.Visible)
+               Dim shown As String = main.lblTime.Text
+               For i As Integer = 1 To 12
+                   Pump()
+               Next
+               Assert.Equal(Today.ToShortDateString, main.lblDateTime.Text)
+               Assert.NotEqual(shown, main.lblTime.Text)
+               Assert.InRange(DateDiff(DateInterval.Second, CDate(main.lblTime.Text), TimeOfDay), 0, 2)
+               main.Dispose()
            End Sub)
     End Sub
 
