@@ -17,11 +17,11 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>
-    ''' The company on 15-minute rounding, weeks from Monday, the given overtime option; Smith (rates
+    ''' The company on 15-minute rounding, weeks from Monday, auto-lunch of 30 minutes after 6 hours (off), the given overtime option; Smith (rates
     ''' 15 / 22.5) and Doe (20 / 30) with punches from 12/08/2026 to 12/15/2026, one before and one open.
     ''' </summary>
-    Private Shared Sub Punches(ByVal otOption As Integer, Optional ByVal autoLunch As Integer = 0)
-        Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set PRounding = 6, WkBeginDay = 'Monday', AutoAfterHours = 6, AutoDeductMin = 30, OTOption = " & otOption & ", AutoLunch = " & autoLunch)
+    Private Shared Sub Punches(ByVal otOption As Integer)
+        Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set PRounding = 6, WkBeginDay = 'Monday', AutoAfterHours = 6, AutoDeductMin = 30, OTOption = " & otOption)
         For Each emp As String In {"John Smith 15 22.5|08 08:07:10|08 16:52:40|0|09 08:00|09 18:30|0|10 08:00|10 12:00|1|10 12:30|10 20:45|0|11 07:00|11 20:00|0|12 22:00|13 06:00|0|14 08:00|14 17:00|0|15 08:00|15 10:00|2",
                                    "Jane Doe 20 30|08 09:00|08 17:00|3|09 09:00|09 19:00|0|14 09:00|14 13:00|4|01 09:00|01 17:00|0|15 09:00||0"}
             Dim f() As String = emp.Split("|"c)
