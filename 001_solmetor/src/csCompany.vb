@@ -61,7 +61,7 @@ Public Class csCompany
 
         StsTbl.Columns.Add("Minute")
 
-        While i <> 61
+        While i <> 60
             If i <= 9 Then
                 StsTbl.Rows.Add("0" & i.ToString)
             Else

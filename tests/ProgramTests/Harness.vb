@@ -10,6 +10,8 @@ Public Module Harness
     Public ReadOnly DataFolder As String = System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "/PRIREVEL Time Clock/"
     ''' <summary>The texts of the message boxes and the titles of the dialogs seen, in order.</summary>
     Public ReadOnly Seen As New List(Of String)
+    ''' <summary>The first failure met inside a dialog's own loop; Ribbon raises it in the test.</summary>
+    Public Failure As Exception
     Private ReadOnly Answers As New Queue(Of Action(Of Form))
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
@@ -25,6 +27,7 @@ Public Module Harness
         reg.SetDemo()
         Seen.Clear()
         Answers.Clear()
+        Failure = Nothing
     End Sub
 
     ''' <summary>Runs SQL on the program's database and gives the first column of the first row.</summary>
@@ -45,6 +48,30 @@ Public Module Harness
     ''' <summary>Answers the next dialog with the given button.</summary>
     Public Sub Answer(ByVal result As DialogResult)
         Answers.Enqueue(Sub(f) f.DialogResult = result)
+    End Sub
+
+    ''' <summary>
+    ''' Works the next dialog (a T) from inside its own modal loop, so the message boxes it opens are
+    ''' answered too; a dialog that its own buttons did not close is closed after.
+    ''' </summary>
+    Public Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
+        Answer(Sub(f) f.BeginInvoke(New MethodInvoker(
+            Sub()
+                Try
+                    act(DirectCast(f, T))
+                Catch ex As Exception
+                    If Failure Is Nothing Then Failure = ex
+                End Try
+                If f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
+            End Sub)))
+    End Sub
+
+    ''' <summary>Clicks a ribbon item's button as the mouse does (nothing happens while it is hidden).</summary>
+    Public Sub Ribbon(ByVal item As DevExpress.XtraBars.BarItem)
+        Dim views As List(Of Control) = GetType(DevExpress.XtraBars.BarItem).GetField("views", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(item)
+        DirectCast(views(0), Button).PerformClick()
+        Pump()
+        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
     End Sub
 
     ''' <summary>Runs a test body on the UI thread, with dialogs answered, and waits for it.</summary>

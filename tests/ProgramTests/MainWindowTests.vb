@@ -6,11 +6,8 @@ Imports Infragistics.Win.UltraWinGrid
 <Collection("Program")>
 Public Class MainWindowTests
 
-    Private Shared Failure As Exception
-
     Public Sub New()
         FreshData()
-        Failure = Nothing
     End Sub
 
     Private Shared Function Started() As solmetor.frmMainNew
@@ -19,28 +16,6 @@ Public Class MainWindowTests
         Pump()
         Return main
     End Function
-
-    ''' <summary>Clicks a ribbon item's button as the mouse does (nothing happens while it is hidden).</summary>
-    Private Shared Sub Ribbon(ByVal item As DevExpress.XtraBars.BarItem)
-        Dim views As List(Of Control) = GetType(DevExpress.XtraBars.BarItem).GetField("views", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(item)
-        DirectCast(views(0), Button).PerformClick()
-        Pump()
-        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
-    End Sub
-
-    ''' <summary>Works the next dialog (a T) from inside its own modal loop, so its message boxes are answered too; the act must close it with the dialog's own buttons.</summary>
-    Private Shared Sub OnForm(Of T As Form)(ByVal act As Action(Of T))
-        Answer(Sub(f) f.BeginInvoke(New MethodInvoker(
-            Sub()
-                Try
-                    act(DirectCast(f, T))
-                    If f.Visible AndAlso f.DialogResult = DialogResult.None Then Throw New Exception(f.Text & " stayed open.")
-                Catch ex As Exception
-                    Failure = ex
-                    f.Close()
-                End Try
-            End Sub)))
-    End Sub
 
     ''' <summary>Types the text into the box and presses Enter.</summary>
     Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String)
@@ -207,10 +182,11 @@ Public Class MainWindowTests
                        n.txtUserName.Text = "boss@acme.example"
                        n.cmdOK.PerformClick()
                        n.cmdCancel.PerformClick()
+                       shown &= "|" & n.Visible.ToString()
                    End Sub)
                Ribbon(main.cmdUpgrade)
                Assert.StartsWith("Thank you for using the PRIREVEL Time Clock Free Edition, this version allows you to manage up to 3 active employees.", shown)
-               Assert.EndsWith("|Continue", shown)
+               Assert.EndsWith("|Continue|False", shown)
                Assert.Equal("The information you have enter wasn't found in our active customer database.", Seen.Last())
                main.Dispose()
            End Sub)

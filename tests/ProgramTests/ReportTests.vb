@@ -7,12 +7,10 @@ Imports System.Text.RegularExpressions
 <Collection("Program")>
 Public Class ReportTests
 
-    Private Shared Failure As Exception
     Private Shared Report As String
 
     Public Sub New()
         FreshData()
-        Failure = Nothing
         Report = Nothing
     End Sub
 
@@ -68,24 +66,13 @@ Public Class ReportTests
         Assert.False(main.rpgReports.Visible)
         Ribbon(main.cmdAdmin)
         Assert.True(main.rpgReports.Visible)
-        Answer(Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                          Try
-                                                              If employee IsNot Nothing Then DirectCast(f, solmetor.frmPrintOption).cboEmployee.Text = employee
-                                                              Report = Run(DirectCast(f, T))
-                                                          Catch ex As Exception
-                                                              Failure = ex
-                                                          End Try
-                                                          f.Close()
-                                                      End Sub)))
+        OnForm(Of T)(Sub(f)
+                         If employee IsNot Nothing Then DirectCast(CObj(f), solmetor.frmPrintOption).cboEmployee.Text = employee
+                         Report = Run(f)
+                     End Sub)
         Ribbon(item(main))
         main.Dispose()
-        If Failure IsNot Nothing Then Throw New Exception(Failure.Message, Failure)
         Assert.NotNull(Report)
-    End Sub
-
-    Private Shared Sub Ribbon(ByVal item As DevExpress.XtraBars.BarItem)
-        DirectCast(GetType(DevExpress.XtraBars.BarItem).GetField("views", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(item)(0), Button).PerformClick()
-        Pump()
     End Sub
 
     <Fact>
