@@ -16,7 +16,7 @@ Partial Class frmPrintOption
         '
         Me.lblEmployee.BackColor = System.Drawing.Color.Transparent
         Me.lblEmployee.Font = New System.Drawing.Font("Arial", 8.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblEmployee.Location = New System.Drawing.Point(Me.lblDates_0.Left, 12)
+        Me.lblEmployee.Location = New System.Drawing.Point(Me.lblDates_0.Left, 22)
         Me.lblEmployee.Name = "lblEmployee"
         Me.lblEmployee.Size = New System.Drawing.Size(Me.lblDates_0.Width, 21)
         Me.lblEmployee.Text = "Employee"
@@ -25,12 +25,12 @@ Partial Class frmPrintOption
         'cboEmployee
         '
         Me.cboEmployee.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboEmployee.Location = New System.Drawing.Point(Me.dtFrom.Left, 12)
+        Me.cboEmployee.Location = New System.Drawing.Point(Me.dtFrom.Left, 22)
         Me.cboEmployee.Name = "cboEmployee"
         Me.cboEmployee.Size = New System.Drawing.Size(Me.dtTo.Right - Me.dtFrom.Left, 21)
         Me.cboEmployee.TabIndex = 69
         '
-        'frmPrintOption: the employee row goes in the empty strip above the dates, lined up with
+        'frmPrintOption: the employee row goes under the header, above the dates, lined up with
         'them as the base form has laid them out.
         '
         Me.Panel1.Controls.Add(Me.lblEmployee)
