@@ -16,9 +16,17 @@ Public Module Harness
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
     Private WithEvents Watch As System.Windows.Forms.Timer
+    Private Saved As String
 
     ''' <summary>Gives the program a new data folder holding a fresh database (free edition, company id 1000).</summary>
     Public Sub FreshData()
+        If Saved Is Nothing Then
+            ' The machine's own data folder is set aside for the run and put back at its end.
+            Saved = DataFolder.TrimEnd("/"c) & " (before tests)"
+            If System.IO.Directory.Exists(DataFolder) Then System.IO.Directory.Move(DataFolder, Saved)
+            AddHandler AppDomain.CurrentDomain.DomainUnload, AddressOf PutBack
+            AddHandler AppDomain.CurrentDomain.ProcessExit, AddressOf PutBack
+        End If
         If System.IO.Directory.Exists(DataFolder) Then System.IO.Directory.Delete(DataFolder, True)
         System.IO.Directory.CreateDirectory(DataFolder)
         System.IO.File.Copy(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "solmetor.vdb3"), DataFolder & "solmetor.vdb3")
@@ -28,6 +36,11 @@ Public Module Harness
         Seen.Clear()
         Answers.Clear()
         Failure = Nothing
+    End Sub
+
+    Private Sub PutBack(ByVal sender As Object, ByVal e As EventArgs)
+        If System.IO.Directory.Exists(DataFolder) Then System.IO.Directory.Delete(DataFolder, True)
+        If System.IO.Directory.Exists(Saved) Then System.IO.Directory.Move(Saved, DataFolder)
     End Sub
 
     ''' <summary>Runs SQL on the program's database and gives the first column of the first row.</summary>
