@@ -12,7 +12,7 @@ Public Class AdminTests
 
     ''' <summary>The main window as started, with administration activated (free edition: a message).</summary>
     Private Shared Function Admin(Optional ByVal main As solmetor.frmMainNew = Nothing) As solmetor.frmMainNew
-        If main Is Nothing Then main = New solmetor.frmMainNew() : main.Show() : Pump()
+        If main Is Nothing Then main = Started()
         Ribbon(main.cmdAdmin)
         Assert.Equal("In the free version the security features are disabled.", Seen.Last())
         Return main
@@ -252,9 +252,7 @@ Public Class AdminTests
     <Fact>
     Public Sub DoubleClickEditsOnlyInAdminModeAndAdminStaysSupervisor()
         Ui(Sub()
-            Dim main As New solmetor.frmMainNew(), checked As Boolean
-            main.Show()
-            Pump()
+            Dim main As solmetor.frmMainNew = Started(), checked As Boolean
             Click(Grid(main), "OnDoubleClick")
             Assert.Empty(Seen)
             Admin(main)
@@ -307,9 +305,7 @@ Public Class AdminTests
     Public Sub SavedDataLocationGoneFallsBackToLocal()
         Ui(Sub()
             Call New solmetor.csRegistration().SetLocation(DataFolder & "gone/solmetor.vdb3")
-            Dim main As New solmetor.frmMainNew()
-            main.Show()
-            Pump()
+            Dim main As solmetor.frmMainNew = Started()
             Assert.StartsWith("PRIREVEL Time Clock was not able to communicate with you network database", Seen.First())
             Assert.Equal("Account Admin", Names(main))
             Assert.DoesNotContain("gone", New EmpGlobal.csGlobal().Conn)

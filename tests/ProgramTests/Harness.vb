@@ -43,6 +43,14 @@ Public Module Harness
         If System.IO.Directory.Exists(Saved) Then System.IO.Directory.Move(Saved, DataFolder)
     End Sub
 
+    ''' <summary>The main window as the program starts it: shown, its start-up run.</summary>
+    Public Function Started() As solmetor.frmMainNew
+        Dim main As New solmetor.frmMainNew()
+        main.Show()
+        Pump()
+        Return main
+    End Function
+
     ''' <summary>Runs SQL on the program's database and gives the first column of the first row.</summary>
     Public Function Scalar(ByVal sql As String) As String
         Dim d As New EmpData.csData()

@@ -10,13 +10,6 @@ Public Class MainWindowTests
         FreshData()
     End Sub
 
-    Private Shared Function Started() As solmetor.frmMainNew
-        Dim main As New solmetor.frmMainNew()
-        main.Show()
-        Pump()
-        Return main
-    End Function
-
     ''' <summary>Types the text into the box and presses Enter.</summary>
     Private Shared Sub Enter(ByVal box As TextBox, ByVal text As String)
         box.Text = text
@@ -45,9 +38,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub ClockInAndOutFromTheList()
         Ui(Sub()
-               Dim main As New solmetor.frmMainNew()
-               main.Show()
-               Pump()
+               Dim main As solmetor.frmMainNew = Started()
                Assert.Equal("PRIREVEL Time Clock -  (Company ID:1000) Version: 4.18", main.Text)
                Ctl(Of UltraGrid)(main, "lstEmployees").Rows(0).Selected = True
                main.cmdClockin.PerformClick()

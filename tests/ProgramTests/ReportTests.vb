@@ -60,9 +60,7 @@ Public Class ReportTests
     ''' activated, then the ribbon item's dialog (T) with its employee chosen, if any, and Run Report.
     ''' </summary>
     Private Shared Sub FromRibbon(Of T As Form)(ByVal item As Func(Of solmetor.frmMainNew, DevExpress.XtraBars.BarItem), Optional ByVal employee As String = Nothing)
-        Dim main As New solmetor.frmMainNew()
-        main.Show()
-        Pump()
+        Dim main As solmetor.frmMainNew = Started()
         Assert.False(main.rpgReports.Visible)
         Ribbon(main.cmdAdmin)
         Assert.True(main.rpgReports.Visible)
