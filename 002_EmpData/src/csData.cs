@@ -134,7 +134,7 @@ namespace EmpData
                 }
                 oConn.ConnectionString = sConnVistaDB;
                 VistaDBCommand cmd = new VistaDBCommand("", oConn);
-                sSQL.Replace("''", "NULL");
+                sSQL = EmptyValue.Replace(sSQL, "NULL");
                 cmd.Connection.Open();
                 cmd.CommandText = sSQL;
                 cmd.ExecuteNonQuery();
@@ -147,6 +147,7 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
+                if (oConn != null) oConn.Close();
                 e = null;
             }
         }
@@ -322,6 +323,7 @@ namespace EmpData
                 // This appends rather than replaces, so messages from failed SetParameter calls in
                 // the same sequence stay visible.
                 sErrorReturn = sErrorReturn + e.Message;
+                if (cmd != null) cmd.Connection.Close();
                 e = null;
             }
         }
@@ -379,6 +381,7 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
+                if (cmd != null) cmd.Connection.Close();
                 e = null;
             }
         }
@@ -394,6 +397,7 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
+                if (cmd != null) cmd.Connection.Close();
                 e = null;
             }
         }
@@ -408,7 +412,7 @@ namespace EmpData
                 oConn.ConnectionString = sConnVistaDB;
                 VistaDBCommand cmd = new VistaDBCommand("", oConn);
                 DataTable dt = new DataTable("FillDate");
-                sSQL.Replace("''", "NULL");
+                sSQL = EmptyValue.Replace(sSQL, "NULL");
                 cmd.Connection.Open();
                 cmd.CommandText = sSQL;
                 cmd.ExecuteNonQuery();
@@ -420,15 +424,21 @@ namespace EmpData
                 da.Fill(dt);
                 dtDataOut = dt;
                 cmd = null;
+                oConn.Close();
                 oConn = null;
             }
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
+                if (oConn != null) oConn.Close();
                 e = null;
             }
         }
 
+        // An empty quoted value ('' after =, a comma or a bracket and before a comma, a bracket,
+        // WHERE or the end) is written as NULL; a doubled quote inside a value is left alone.
+        static readonly System.Text.RegularExpressions.Regex EmptyValue = new System.Text.RegularExpressions.Regex(
+            @"(?<=[=,(]\s*)''(?=\s*(,|\)|$|WHERE\b))", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
         string sSQLPass = "";
         string sErrorReturn = "";
         private string sDataBaseName = "solmetor.vdb3";

@@ -50,15 +50,15 @@ namespace EmpGlobal
                     sR = r.ReadToEnd();
                     sRF = "";
                     r.Close();
-                    // The prefix is stripped so that File.Exists tests the bare path.
-                    sRF = sR.Replace("Data Source = ", "");
+                    // The prefix and any line break are stripped so that File.Exists tests the bare path.
+                    sRF = sR.Replace("Data Source = ", "").Trim();
                     if (System.IO.File.Exists(sRF))
                     {
                         // The check is case-sensitive; a path that exists but lacks "vdb3" falls
                         // back to the default.
                         if (sRF.Contains("vdb3"))
                         {
-                            sR = "Data Source = " + sR;
+                            sR = "Data Source = " + sRF;
                             sL = sR;
                         }
                     }

@@ -162,6 +162,13 @@ namespace LibraryTests
             string local = "Data Source = " + Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) + "\\PRIREVEL Time Clock\\";
             try
             {
+                // A saved line break, and a saved connection string, name the same file.
+                foreach (string saved in new[] { db.DbFile + "\r\n", "Data Source = " + db.DbFile })
+                {
+                    File.WriteAllText(TestDatabase.Location, saved);
+                    Assert.Equal("Data Source = " + db.DbFile, g.Conn);
+                    Assert.Equal("", g.sErr);
+                }
                 File.Delete(TestDatabase.Location);
                 Assert.Equal(local, g.Conn);
                 Assert.Equal("", g.sErr);
@@ -204,6 +211,9 @@ namespace LibraryTests
                 Assert.Equal("", d.ErrorReturn);
                 DataRow r = Fill("Select Top 1 PlaceHolder, ClockIn From tblEmpTimeClock WHERE ((ClockIn >= '12/15/2026') AND ((ClockOut) Is Null)) Order By PlaceHolder Desc").Rows[0];
                 Assert.Equal(new object[] { d.DataOut.Rows[0][0], at }, r.ItemArray);
+                d = Data("INSERT INTO TmpHourBrakeDrown (DateIn) VALUES ('')");
+                d.InsertDataVistaDB();
+                Assert.Equal(1L, Fill("Select Count(*) From TmpHourBrakeDrown Where DateIn Is Null").Rows[0][0]);
 
                 Run("UPDATE tblEmpCompanies SET WkBeginTime = #7:00 AM#, DemEnd = #" + at.Date.AddDays(30) + "#, IsCust = True, Slogan = '12:00 AM'");
                 DataRow c = Fill("Select WkBeginTime, DemEnd, IsCust, Slogan From tblEmpCompanies").Rows[0];
@@ -220,6 +230,8 @@ namespace LibraryTests
             Run("sp_Emp_Company_Update 402,'Acme, ''Best''' ,'','','','boss@acme.test','1 Main St','','','Town','ST','12345','',0,'555-0100','555-0101','secret', 1, 2, 1, 0, 0, 'Monday', '7:00 AM' , 0, 1, 0, 1, 8.5, 30");
             DataRow c = Fill("Select CompanyName, AdminPassword, WkBeginTime, PRounding, AutoAfterHours From tblEmpCompanies").Rows[0];
             Assert.Equal(new object[] { "Acme, 'Best'", "secret", "7:00 AM", 2L, 8.5 }, c.ItemArray);
+            // The empty values are stored as NULL; the doubled quotes in the name stay quotes.
+            Assert.Equal(1L, Fill("Select Count(*) From tblEmpCompanies Where FedTaxID Is Null And Street2 Is Null").Rows[0][0]);
             Assert.Equal("Admin", Fill("sp_EmpEmployees_Select 971").Rows[0]["Lastname"]);
 
             Run("DROP PROCEDURE sp_Check_413");
