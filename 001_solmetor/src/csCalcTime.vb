@@ -727,7 +727,7 @@ Public Class csCalcTime
             Case 0 : Return "Overtime Not Calculated"
             Case 1 : Return "OT Caclulated at 1.5x for over 40 Hours a week"
             Case 2 : Return "OT Caclulated at 1.5x for over 8 Hours a a day and 2.0x over 12 hours a day"
-            Case Else : Return "Overtime Not Calculated'"
+            Case Else : Return "Overtime Not Calculated"
 
         End Select
     End Function
@@ -797,9 +797,9 @@ Public Class csCalcTime
         Dim lHours As Long = 0
         Dim lMinutes As Long = 0
 
-        ' DateDiff with DateInterval.Hour counts hour boundaries crossed, not elapsed hours, so
-        ' the remainder can be negative, e.g. 8:50 to 9:10 gives 1 hour and 20 - 60 = -40 minutes.
-        ' The sign is dropped before the text is built.
+        ' DateDiff with DateInterval.Hour gives elapsed whole hours, so the remainder of a forward
+        ' span is 0 to 59 minutes, e.g. 8:50 to 9:10 gives 0 hours and 20 minutes. The sign of a
+        ' backward span's remainder is dropped before the text is built.
         lMinutes = DateDiff(DateInterval.Minute, dtFromDate, dtToDate)
         lHours = DateDiff(DateInterval.Hour, dtFromDate, dtToDate)
         lMinutes = lMinutes - (lHours * 60)

@@ -260,8 +260,9 @@ Partial Class frmCreateAccount
         Me.txtPassconfirm.Location = New System.Drawing.Point(172, 169)
         Me.txtPassconfirm.Name = "txtPassconfirm"
         Me.txtPassconfirm.Size = New System.Drawing.Size(198, 23)
+        Me.txtPassconfirm.PasswordChar = Global.Microsoft.VisualBasic.ChrW(35)
         Me.txtPassconfirm.TabIndex = 5
-        Me.txtPassconfirm.Text = "password"
+        Me.txtPassconfirm.Text = ""
         '
         'Label11
         '
@@ -280,8 +281,9 @@ Partial Class frmCreateAccount
         Me.txtAdminPassword.Location = New System.Drawing.Point(172, 140)
         Me.txtAdminPassword.Name = "txtAdminPassword"
         Me.txtAdminPassword.Size = New System.Drawing.Size(198, 23)
+        Me.txtAdminPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(35)
         Me.txtAdminPassword.TabIndex = 4
-        Me.txtAdminPassword.Text = "password"
+        Me.txtAdminPassword.Text = ""
         '
         'Label10
         '

@@ -91,6 +91,7 @@ Friend Class frmEmployee
 
         If obj.ErrorReturn <> "" Then
             MessageBox.Show(obj.ErrorReturn)
+            Exit Sub
         End If
 
         With obj
@@ -217,20 +218,22 @@ Friend Class frmEmployee
                 obj.InsertEmpEmployees()
                 ' The insert supplies the new EmpID.
                 lEmpID = obj.EmpID
-                MessageBox.Show("Employee Information has been Added.", "Add Employee")
+                If obj.ErrorReturn = "" Then MessageBox.Show("Employee Information has been Added.", "Add Employee")
 
             Case 2
                 obj.UpdateEmpEmployees()
-                MessageBox.Show("Employee Information has been Updated.", "Update Employee Info")
+                If obj.ErrorReturn = "" Then MessageBox.Show("Employee Information has been Updated.", "Update Employee Info")
 
 
         End Select
+        ' A failed save is shown and the form stays open with what was typed.
+        If obj.ErrorReturn <> "" Then
+            MessageBox.Show(obj.ErrorReturn)
+            Exit Sub
+        End If
         iWhatEmp = 0
         ' The main form's list is refreshed before this form closes.
         frmMainNew.GlobalForm.FillIt()
-        If obj.ErrorReturn <> "" Then
-            MessageBox.Show(obj.ErrorReturn)
-        End If
 
         Me.Close()
 

@@ -238,10 +238,10 @@ Partial Friend Class frmMain
         ueNavigation.Groups(1).Enabled = False
         ueNavigation.Groups(2).Enabled = False
 
-        lblDateTime.Text = Format(Today, "dddd mmm, dd yyyy")
+        lblDateTime.Text = Format(Today, "dddd MMM, dd yyyy")
         lblTime.Text = TimeOfDay
 
-        lblDateTime2.Text = Format(Today, "dddd mmm, dd yyyy")
+        lblDateTime2.Text = Format(Today, "dddd MMM, dd yyyy")
         lblTime2.Text = TimeOfDay
 
         FillIt()
@@ -761,6 +761,9 @@ Partial Friend Class frmMain
         If lstEmployees.Rows.Count = 1 Then
             MessageBox.Show("You only have one active employee please add a new employee before deactivating this one.", "Delete Employee", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
+        ElseIf lstEmployees.Selected.Rows.Count = 0 Then
+            MessageBox.Show("Please click on an employee first.")
+            Exit Sub
         Else
 
             Dim sMessage As String = "Are you sure that you want to De-Activate " & lstEmployees.Selected.Rows(0).Cells(2).Text.ToString() & " from the system?"
@@ -875,6 +878,7 @@ Partial Friend Class frmMain
 
     Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         If Me.WindowState = FormWindowState.Minimized Then
+            modTools.AddIconToTray(Me)
         End If
 
     End Sub

@@ -98,13 +98,13 @@ Public Class frmMainNew
 
                 If ctc.ErrorReturn <> "" Then
                     MessageBox.Show(ctc.ErrorReturn.ToString)
+                Else
+                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " was Clocked In at " & TimeOfDay & " on " & Today & ".", "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Green
+                    lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Green
                 End If
 
                 ctc = Nothing
-
-                MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " was Clocked In at " & TimeOfDay & " on " & Today & ".", "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Green
-                lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Green
             End If
         End If
 
@@ -146,6 +146,11 @@ Public Class frmMainNew
                 EmpData.SQL = SQL
                 EmpData.FillDataTableVistaDB()
                 dt2 = EmpData.DataOut
+                If dt2.Rows.Count = 0 Then
+                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " is not clocked in.")
+                    SelectPerson()
+                    Exit Sub
+                End If
                 dr = dt2.Rows(0)
 
                 Dim cxc As New EmpTimeClock.csEmpTimeClock
@@ -156,12 +161,12 @@ Public Class frmMainNew
 
                 If cxc.ErrorReturn <> "" Then
                     MessageBox.Show(cxc.ErrorReturn.ToString)
+                Else
+                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Red
+                    lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Red
                 End If
                 cxc = Nothing
-
-                MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Red
-                lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Red
 
             End If
         End If
@@ -466,7 +471,11 @@ Public Class frmMainNew
                     EmpData.SQL = SQL
                     EmpData.UpdateDataVistaDB()
 
-                    MessageBox.Show(sEmpName & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If EmpData.ErrorReturn <> "" Then
+                        MessageBox.Show(EmpData.ErrorReturn)
+                    Else
+                        MessageBox.Show(sEmpName & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
                 Else
                     'in the person
                     SQL = "INSERT INTO [tblEmpTimeClock] "
@@ -476,7 +485,11 @@ Public Class frmMainNew
                     EmpData.SQL = SQL
                     EmpData.UpdateDataVistaDB()
 
-                    MessageBox.Show(sEmpName & " was Clocked In at " & TimeOfDay & " on " & Today & ".", "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    If EmpData.ErrorReturn <> "" Then
+                        MessageBox.Show(EmpData.ErrorReturn)
+                    Else
+                        MessageBox.Show(sEmpName & " was Clocked In at " & TimeOfDay & " on " & Today & ".", "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    End If
                 End If
             End If
 
@@ -541,6 +554,10 @@ Public Class frmMainNew
         Dim ssmyEmp As New Employee.csEmployee
         If lstEmployees.Rows.Count = 1 Then
             MessageBox.Show("You only have one active employee please add a new employee before deactivating this one.", "Delete Employee", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
+        If lstEmployees.Selected.Rows.Count = 0 Then
+            MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
@@ -633,6 +650,7 @@ Public Class frmMainNew
     End Sub
 
     Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+        If Me.WindowState = FormWindowState.Minimized Then AddIconToTray(Me)
     End Sub
 
 #Region "New Ribbon Stuff"

@@ -136,6 +136,7 @@ Friend Class frmPrintOptionMult
             MessageBox.Show("PRIREVEL Time Clock is unable to process your payroll report for the period selected. This is normally due to an invalid time entry, please review all your employee time entries and verify they are valid. Specifically this is normally due to a NEGETIVE time entry.", "Unable to process payroll", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Dim EditTime As New frmEditTimes
             EditTime.ShowDialog()
+            EditTime.Dispose()
 
         Else
             'Switch tables - Created a clean table field verse a predefined table
@@ -241,10 +242,9 @@ Friend Class frmPrintOptionMult
                         lDaysWorked = 0
 
                         For Each drNewRow In dtPayPeriods.Rows
-                            ' A row counts only if both DateIn and DateOut fall inside this
-                            ' period. A row whose DateIn and DateOut lie in different periods
-                            ' matches neither.
-                            sSelect = "EmpID = '" & drEmp("EmpID") & "' and DateIn >= '" & drNewRow("PeriodFrom").ToString & "' and DateOut <= '" & drNewRow("PeriodTo").ToString & "'"
+                            ' A worked row (TransTypeID 0) counts in the period of its DateIn,
+                            ' so a shift that ends in the next period is counted once.
+                            sSelect = "EmpID = '" & drEmp("EmpID") & "' and TransTypeID = '0' and DateIn >= '" & drNewRow("PeriodFrom").ToString & "' and DateIn <= '" & drNewRow("PeriodTo").ToString & "'"
                             Dim drDays As DataRow() = dtFillDate.Select(sSelect)
                             For iCounter = 0 To drDays.Length - 1
                                 drNewRow = drDays(iCounter)
@@ -296,10 +296,11 @@ Friend Class frmPrintOptionMult
                         Dim drDays As DataRow() = dtFillDate.Select(sSelect)
                         For iCounter = 0 To drDays.Length - 1
                             drNewRow = drDays(iCounter)
-                            ' All of the employee's rows with this DateIn are summed together, so
-                            ' several punches on one day are judged against the 8-hour limit as
-                            ' one day. The day is counted once, on the first of its rows.
-                            sSelect = "EmpID = '" & drEmp("EmpID") & "' and DateIn = '" & drNewRow("DateIn").ToString & "'"
+                            ' All of the employee's worked rows (TransTypeID 0) with this DateIn
+                            ' are summed together, so several punches on one day are judged
+                            ' against the 8-hour limit as one day. The day is counted once, on
+                            ' the first of its rows.
+                            sSelect = "EmpID = '" & drEmp("EmpID") & "' and TransTypeID = '0' and DateIn = '" & drNewRow("DateIn").ToString & "'"
                             Dim drDaysWorked2 As DataRow() = dtFillDate.Select(sSelect)
                             For iCounter2 = 0 To drDaysWorked2.Length - 1
                                 drDaysWorked = drDaysWorked2(iCounter2)

@@ -135,7 +135,9 @@ Friend Class frmPrintPayrollSum
         ' A failed call (normally a negative time entry) is handled as the detail reports do.
         If csSQL.ErrorReturn <> "" Then
             MessageBox.Show("PRIREVEL Time Clock is unable to process your payroll report for the period selected. This is normally due to an invalid time entry, please review all your employee time entries and verify they are valid. Specifically this is normally due to a NEGETIVE time entry.", "Unable to process payroll", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Call New frmEditTimes().ShowDialog()
+            Using EditTime As New frmEditTimes
+                EditTime.ShowDialog()
+            End Using
             Exit Sub
         End If
 
@@ -244,11 +246,12 @@ Friend Class frmPrintPayrollSum
 
                     For Each dRowPer In dtPayPeriods.Rows
                         ' Add all minutes together
-                        sFilter = "EmpID = '" & dRowEmp("EmpID") & "' and DateIn >= '" & dRowPer("PeriodFrom").ToString & "' and DateOut <= '" & dRowPer("PeriodTo").ToString & "'"
+                        sFilter = "EmpID = '" & dRowEmp("EmpID") & "' and TransTypeID = '0' and DateIn >= '" & dRowPer("PeriodFrom").ToString & "' and DateIn <= '" & dRowPer("PeriodTo").ToString & "'"
 
-                        ' A row counts only when both DateIn and DateOut fall inside the same
-                        ' period. The period bounds go through text and are parsed back by Select,
-                        ' so they follow the current culture's date format.
+                        ' A worked row (TransTypeID 0) counts in the period of its DateIn, so a
+                        ' shift that ends in the next period is counted once. The period bounds
+                        ' go through text and are parsed back by Select, so they follow the
+                        ' current culture's date format.
                         For Each dRow In dtReportData.Select(sFilter)
                             wRTotal = wRTotal + CDbl(dRow("RTotalMinutes"))
 
@@ -300,7 +303,7 @@ Friend Class frmPrintPayrollSum
                     For Each dRowWork In dtReportData.Select(sFilter)
                         'Do this for each Day
 
-                        sFilter = "EmpID = '" & dRowEmp("EmpID") & "' and DateIn = '" & dRowWork("DateIn").ToString & "'"
+                        sFilter = "EmpID = '" & dRowEmp("EmpID") & "' and TransTypeID = '0' and DateIn = '" & dRowWork("DateIn").ToString & "'"
 
                         For Each dRow In dtReportData.Select(sFilter)
                             ' RegTime was zeroed above, so 0 means this row's minutes are not yet
@@ -317,8 +320,8 @@ Friend Class frmPrintPayrollSum
                         ' Daily rule: the first 480 minutes are regular, the next 240
                         ' time-and-a-half, and the rest double. For example, 780 minutes gives 8
                         ' regular, 4 at 1.5 and 1 double, and 600 gives 8 and 2. A day already
-                        ' counted leaves wRTotal at 0 and adds nothing. Minutes from every
-                        ' TransTypeID of that day are included.
+                        ' counted leaves wRTotal at 0 and adds nothing. Only worked minutes
+                        ' (TransTypeID 0) of that day are included.
                         If wRTotal >= 481 Then
                             'over SRT
                             wTotal = wTotal + 8

@@ -45,16 +45,22 @@ Public Class AdminTests
     <Fact>
     Public Sub AddEmployee()
         Ui(Sub()
-            Dim main = Admin(), supervisors As Integer
+            Dim main = Admin(), supervisors As Integer, stayed As Boolean
             OnForm(Of solmetor.frmEmployee)(Sub(e)
                 supervisors = e.cboSupervisor.Rows.Count
                 e.txtEmployeeFirst.Text = "Ann"
                 e.cmdSaveExit.PerformClick()
                 e.txtEmployeeLast.Text = "Lee"
+                ' A save the database refuses is shown as such and leaves the form open to save again.
+                Scalar("CREATE TRIGGER NoSave BEFORE INSERT ON tblEmpEmployees BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+                e.cmdSaveExit.PerformClick()
+                stayed = e.Visible
+                Scalar("DROP TRIGGER NoSave")
                 e.cmdSaveExit.PerformClick()
             End Sub)
             Ribbon(main.cmdAddEmployee)
-            Assert.Equal({"You must enter the first and last name of the employee", "Employee Information has been Added."}, Seen.Skip(2))
+            Assert.Equal({"You must enter the first and last name of the employee", "disk full", "Employee Information has been Added."}, Seen.Skip(2).Select(Function(s) If(s.Contains("disk full"), "disk full", s)))
+            Assert.True(stayed)
             Assert.Equal(1, supervisors)
             Assert.Equal("ALee|971|12", Emp("EmailAddr || '|' || SupervisorID || '|' || length(EmpPassword)", "Lee"))
             Assert.Equal("Account Admin,Ann Lee", Names(main))
@@ -87,15 +93,23 @@ Public Class AdminTests
     Public Sub DeActivateEmployee()
         Ui(Sub()
             AddEmp("Ann", "Lee")
+            AddEmp("Bob", "Stone")
             Dim main = Admin()
             Pick(main, "Ann Lee")
             Answer(DialogResult.No)
             Ribbon(main.cmdDeActivateEmployee)
-            Assert.Equal("Account Admin,Ann Lee", Names(main))
+            Assert.Equal("Account Admin,Ann Lee,Bob Stone", Names(main))
             Answer(DialogResult.Yes)
             Ribbon(main.cmdDeActivateEmployee)
             Assert.Equal("Are you sure that you want to De-Activate Ann Lee from the system?", Seen.Last())
             Assert.Equal("False", Emp("Active", "Lee"))
+            Assert.Equal("Account Admin,Bob Stone", Names(main))
+            ' The refreshed list has no employee chosen.
+            Ribbon(main.cmdDeActivateEmployee)
+            Assert.Equal("Please click on an employee first.", Seen.Last())
+            Pick(main, "Bob Stone")
+            Answer(DialogResult.Yes)
+            Ribbon(main.cmdDeActivateEmployee)
             Assert.Equal("Account Admin", Names(main))
             Ribbon(main.cmdDeActivateEmployee)
             Assert.Equal("You only have one active employee please add a new employee before deactivating this one.", Seen.Last())

@@ -41,6 +41,13 @@ Public Class MainWindowTests
                Dim main As solmetor.frmMainNew = Started()
                Assert.Equal("PRIREVEL Time Clock -  (Company ID:1000) Version: 4.18", main.Text)
                Ctl(Of UltraGrid)(main, "lstEmployees").Rows(0).Selected = True
+               ' A punch the database refuses is shown as such, not as done.
+               Scalar("CREATE TRIGGER NoPunch BEFORE INSERT ON tblEmpTimeClock BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+               main.cmdClockin.PerformClick()
+               Assert.Contains("disk full", Seen.Last())
+               Assert.Equal(Color.Red, Ctl(Of UltraGrid)(main, "lstEmployees").Rows(0).Cells(1).Appearance.BackColor)
+               Scalar("DROP TRIGGER NoPunch")
+               Click(Ctl(Of UltraGrid)(main, "lstEmployees"))
                main.cmdClockin.PerformClick()
                Assert.StartsWith("Account Admin was Clocked In at", Seen.Last())
                Assert.Equal(Color.Green, Ctl(Of UltraGrid)(main, "lstEmployees").Rows(0).Cells(1).Appearance.BackColor)

@@ -20,7 +20,7 @@ Public Class ReportTests
     ''' </summary>
     Private Shared Sub Punches(ByVal otOption As Integer)
         Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set PRounding = 6, WkBeginDay = 'Monday', AutoAfterHours = 6, AutoDeductMin = 30, OTOption = " & otOption)
-        For Each emp As String In {"John Smith 15 22.5|08 08:07:10|08 16:52:40|0|09 08:00|09 18:30|0|10 08:00|10 12:00|1|10 12:30|10 20:45|0|11 07:00|11 20:00|0|12 22:00|13 06:00|0|14 08:00|14 17:00|0|15 08:00|15 10:00|2",
+        For Each emp As String In {"John Smith 15 22.5|08 08:07:10|08 16:52:40|0|09 08:00|09 18:30|0|10 08:00|10 12:00|1|10 12:30|10 20:45|0|11 07:00|11 20:00|0|12 22:00|13 06:00|0|13 22:00|14 06:00|0|14 08:00|14 17:00|0|15 08:00|15 10:00|2",
                                    "Jane Doe 20 30|08 09:00|08 17:00|3|09 09:00|09 19:00|0|14 09:00|14 13:00|4|01 09:00|01 17:00|0|15 09:00||0"}
             Dim f() As String = emp.Split("|"c)
             Dim n() As String = f(0).Split(" "c)
@@ -79,10 +79,11 @@ Public Class ReportTests
                Punches(1)
                FromRibbon(Of solmetor.frmPrintOption)(Function(m) m.cmdSingleEmployee, "Smith, John")
                Assert.DoesNotContain("Doe", Report)
-               Assert.Contains(" Smith, John Reg Time 51 PTO Time 2 Non-Vac Time 0 OT 1.5x 12.75 Sick Time 4 OT 2.0x 0 Vac Time 0 ", Report)
+               ' Worked time only, each punch in the week it starts in: 48.75 + 8 hours, then 9.
+               Assert.Contains(" Smith, John Reg Time 49 PTO Time 2 Non-Vac Time 0 OT 1.5x 16.75 Sick Time 4 OT 2.0x 0 Vac Time 0 ", Report)
                ' Punch times as clocked; hours and minutes after 15-minute rounding (08:00 - 17:00).
                Assert.Contains(" 12/8/2026 8:07 AM 12/8/2026 4:52 PM 9 0 12/9/2026 8:00 AM 12/9/2026 6:30 PM 10 30 ", Report)
-               Assert.Contains(" 12/12/2026 10:00 PM 12/13/2026 6:00 AM 8 0 ", Report)
+               Assert.Contains(" 12/12/2026 10:00 PM 12/13/2026 6:00 AM 8 0 12/13/2026 10:00 PM 12/14/2026 6:00 AM 8 0 ", Report)
            End Sub)
     End Sub
 
@@ -91,8 +92,8 @@ Public Class ReportTests
         Ui(Sub()
                Punches(2)
                FromRibbon(Of solmetor.frmPrintOptionMult)(Function(m) m.cmdMultiEmployee)
-               ' Grouped by name, each with its split by the day (8 hours regular, then 1.5x up to 12, then 2x).
-               Assert.Matches(" Doe, Jane Reg Time 20 PTO Time 0 Non-Vac Time 4 OT 1.5x 2 Sick Time 0 OT 2.0x 0 Vac Time 8 [^-]* -+ Smith, John Reg Time 50 PTO Time 2 Non-Vac Time 0 OT 1.5x 12.5 Sick Time 4 OT 2.0x 1.25 Vac Time 0 ", Report)
+               ' Grouped by name, each with its worked time split by the day (8 hours regular, then 1.5x up to 12, then 2x).
+               Assert.Matches(" Doe, Jane Reg Time 8 PTO Time 0 Non-Vac Time 4 OT 1.5x 2 Sick Time 0 OT 2.0x 0 Vac Time 8 [^-]* -+ Smith, John Reg Time 56 PTO Time 2 Non-Vac Time 0 OT 1.5x 8.75 Sick Time 4 OT 2.0x 1 Vac Time 0 ", Report)
                ' Doe's punch before the range and her open punch are left out.
                Assert.Contains(" PunchType 12/8/2026 9:00 AM 12/8/2026 5:00 PM 8 0 12/9/2026 9:00 AM 12/9/2026 7:00 PM 10 0 12/14/2026 9:00 AM 12/14/2026 1:00 PM 4 0 --", Report)
                Assert.Contains("OT Settings OT Caclulated at 1.5x for over 8 Hours a a day and 2.0x over 12 hours a day", Report)
@@ -105,10 +106,10 @@ Public Class ReportTests
                Punches(1)
                FromRibbon(Of solmetor.frmPrintPayrollSum)(Function(m) m.cmdPayrollTotals)
                Assert.Contains(" Employee Reg Pay 1.5x Pay 2x Pay PTOTime SickTime Vac Time Non Vac ", Report)
-               Assert.Contains(" Doe, Jane 22 0 0 0 0 8 4 Reg Time OT Time 1.5 OT Time 2.0 Total Hours 22 0 0 Pay Rate $20.00 $30.00 $40.00 ", Report)
-               Assert.Contains(" Employee Earnings $440.00 $0.00 $0.00 $440.00 ", Report)
-               Assert.Contains(" Smith, John 51 12.75 0 2 4 0 0 ", Report)
-               Assert.Contains(" Employee Earnings $765.00 $286.88 $0.00 $1,051.88 ", Report)
+               Assert.Contains(" Doe, Jane 10 0 0 0 0 8 4 Reg Time OT Time 1.5 OT Time 2.0 Total Hours 10 0 0 Pay Rate $20.00 $30.00 $40.00 ", Report)
+               Assert.Contains(" Employee Earnings $200.00 $0.00 $0.00 $200.00 ", Report)
+               Assert.Contains(" Smith, John 49 16.75 0 2 4 0 0 ", Report)
+               Assert.Contains(" Employee Earnings $735.00 $376.88 $0.00 $1,111.88 ", Report)
            End Sub)
     End Sub
 
@@ -117,10 +118,10 @@ Public Class ReportTests
         Ui(Sub()
                Punches(2)
                Dim report As String = Run(New solmetor.frmPrintPayrollSum())
-               Assert.Contains(" Doe, Jane 20 2 0 ", report)
-               Assert.Contains(" Employee Earnings $400.00 $60.00 $0.00 $460.00 ", report)
-               Assert.Contains(" Smith, John 50 12.5 1.25 ", report)
-               Assert.Contains(" Employee Earnings $750.00 $281.25 $37.50 $1,068.75 ", report)
+               Assert.Contains(" Doe, Jane 8 2 0 ", report)
+               Assert.Contains(" Employee Earnings $160.00 $60.00 $0.00 $220.00 ", report)
+               Assert.Contains(" Smith, John 56 8.75 1 ", report)
+               Assert.Contains(" Employee Earnings $840.00 $196.88 $30.00 $1,066.88 ", report)
            End Sub)
     End Sub
 
@@ -130,12 +131,12 @@ Public Class ReportTests
                Punches(0)
                Dim report As String = Run(New solmetor.frmPrintOptionMult())
                Assert.Contains(" Doe, Jane Reg Time 10 PTO Time 0 Non-Vac Time 4 OT 1.5x 0 ", report)
-               Assert.Contains(" Smith, John Reg Time 57.75 PTO Time 2 Non-Vac Time 0 OT 1.5x 0 ", report)
-               ' Work punches over 6 hours lose 30 minutes: Doe's one, six of Smith's.
+               Assert.Contains(" Smith, John Reg Time 65.75 PTO Time 2 Non-Vac Time 0 OT 1.5x 0 ", report)
+               ' Work punches over 6 hours lose 30 minutes: Doe's one, seven of Smith's.
                Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set AutoLunch = 1")
                report = Run(New solmetor.frmPrintOptionMult())
                Assert.Contains(" Doe, Jane Reg Time 9.5 ", report)
-               Assert.Contains(" Smith, John Reg Time 54.75 ", report)
+               Assert.Contains(" Smith, John Reg Time 62.25 ", report)
                Assert.Contains(" 12/8/2026 8:07 AM 12/8/2026 4:52 PM 8 30 ", report)
                ' No rounding: 08:07:10 - 16:52:40 counts from 08:07 to 16:53.
                Call New solmetor.csSystemSettings().UpdateCompany("Update tblEmpCompanies Set AutoLunch = 0, PRounding = 0")

@@ -23,6 +23,11 @@ Public Class StartTests
                Dim acct As New solmetor.frmCreateAccount()
                acct.Show()
                Pump()
+               ' No built-in password: both password fields start empty and masked, and an empty one is refused.
+               Assert.Equal("##", acct.txtAdminPassword.Text & acct.txtAdminPassword.PasswordChar & acct.txtPassconfirm.Text & acct.txtPassconfirm.PasswordChar)
+               acct.cmdSaveExit.PerformClick()
+               Assert.Equal("Please select a Password.", Seen.Last())
+               acct.txtAdminPassword.Text = "secret"
                acct.txtCompanyName.Text = ""
                acct.cmdSaveExit.PerformClick()
                Assert.Equal("Please enter your company name.", Seen.Last())
@@ -31,7 +36,6 @@ Public Class StartTests
                acct.txtEmployeeFirst.Text = "Joe"
                acct.txtEmployeeLast.Text = "Employee"
                acct.txtEmailAddress.Text = "joe"
-               acct.txtAdminPassword.Text = "secret"
                acct.optUseUsername.Checked = True
                acct.optPasswordYes.Checked = True
                acct.cmdSaveExit.PerformClick()
