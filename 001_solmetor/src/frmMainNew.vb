@@ -148,7 +148,7 @@ Public Class frmMainNew
                 dt2 = EmpData.DataOut
                 If dt2.Rows.Count = 0 Then
                     MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " is not clocked in.")
-                    SelectPerson()
+                    FillIt()
                     Exit Sub
                 End If
                 dr = dt2.Rows(0)

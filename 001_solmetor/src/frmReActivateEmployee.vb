@@ -30,7 +30,11 @@ Public Class frmReActivateEmployee
                 ' employee drops off.
                 frmMainNew.GlobalForm.FillIt()
                 LoadDeactivatedEmployees()
-                MessageBox.Show("Employee Re-Activation Complete")
+                If myEmployee.ErrorReturn <> "" Then
+                    MessageBox.Show(myEmployee.ErrorReturn)
+                Else
+                    MessageBox.Show("Employee Re-Activation Complete")
+                End If
             End If
         Else
             MessageBox.Show("There are no Employees that are currently de-activated.")

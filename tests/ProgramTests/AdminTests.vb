@@ -128,12 +128,17 @@ Public Class AdminTests
                 r.lstCurrent.ClearSelection()
                 r.cmdSaveExit.PerformClick()
                 r.lstCurrent.Rows(0).Selected = True
+                ' A change the database refuses is shown as such, not as complete.
+                Scalar("CREATE TRIGGER NoSave BEFORE UPDATE ON tblEmpEmployees BEGIN SELECT RAISE(ABORT, 'disk full'); END")
+                r.cmdSaveExit.PerformClick()
+                Scalar("DROP TRIGGER NoSave")
+                r.lstCurrent.Rows(0).Selected = True
                 r.cmdSaveExit.PerformClick()
                 left = r.lstCurrent.Rows.Count
             End Sub)
             Ribbon(main.cmdReActivateEmployee)
             Assert.Equal("Lee", listed)
-            Assert.Equal({"You must first select an Employee to re-activate them.", "Employee Re-Activation Complete"}, Seen.Skip(2))
+            Assert.Equal({"You must first select an Employee to re-activate them.", "disk full", "Employee Re-Activation Complete"}, Seen.Skip(2).Select(Function(s) If(s.Contains("disk full"), "disk full", s)))
             Assert.Equal(0, left)
             Assert.Equal("Account Admin,Ann Lee", Names(main))
             main.Dispose()
