@@ -239,6 +239,7 @@ Public Class AdminTests
                     DirectCast(field("fileNameComboBox"), ComboBox).Text = other
                     DirectCast(field("openSaveButton"), Button).PerformClick()
                 End Sub)
+                n.dlgOpen.InitialDirectory = DataFolder
                 n.cmdBrowse.PerformClick()
                 n.cmdSave.PerformClick()
             End Sub)
