@@ -1,6 +1,5 @@
 using System;
 using System.Data;
-using System.Security.Cryptography;
 using VistaDB;
 using VistaDB.Provider;
 
@@ -91,7 +90,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         /// <summary>
@@ -121,7 +119,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void UpdateDataVistaDB()
@@ -148,7 +145,6 @@ namespace EmpData
             {
                 sErrorReturn = e.Message;
                 if (oConn != null) oConn.Close();
-                e = null;
             }
         }
         /// <summary>
@@ -172,7 +168,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetCommandInsert(string sProcedure)
@@ -195,7 +190,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetCommandUpdate(string sProcedure)
@@ -214,7 +208,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         /// <summary>
@@ -230,7 +223,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetParameterInt(string sParameter, int oValue)
@@ -242,7 +234,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetParameterDouble(string sParameter, double oValue)
@@ -254,7 +245,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetParameterDecimal(string sParameter, decimal oValue)
@@ -266,7 +256,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetParameterDateTime(string sParameter, DateTime oValue)
@@ -278,7 +267,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetParameterBit(string sParameter, bool oValue)
@@ -290,7 +278,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         public void SetParameterImage(string sParameter, ref byte[] oValue)
@@ -302,7 +289,6 @@ namespace EmpData
             catch (Exception e)
             {
                 sErrorReturn = e.Message;
-                e = null;
             }
         }
         
@@ -324,7 +310,6 @@ namespace EmpData
                 // the same sequence stay visible.
                 sErrorReturn = sErrorReturn + e.Message;
                 if (cmd != null) cmd.Connection.Close();
-                e = null;
             }
         }
         /// <summary>
@@ -382,7 +367,6 @@ namespace EmpData
             {
                 sErrorReturn = e.Message;
                 if (cmd != null) cmd.Connection.Close();
-                e = null;
             }
         }
         public void ExecuteUpdateSQL()
@@ -398,7 +382,6 @@ namespace EmpData
             {
                 sErrorReturn = e.Message;
                 if (cmd != null) cmd.Connection.Close();
-                e = null;
             }
         }
         public void InsertDataVistaDB()
@@ -431,7 +414,6 @@ namespace EmpData
             {
                 sErrorReturn = e.Message;
                 if (oConn != null) oConn.Close();
-                e = null;
             }
         }
 
