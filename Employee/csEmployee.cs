@@ -221,7 +221,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // load parameters
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             // get records
             objData.SQL = sSQLLocal;
             objData.FillDataTableVistaDB();
@@ -284,7 +284,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // ADO.NET connection
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             // connect to database, procedure to update records
             objData.SetCommandUpdate("sp_EmpEmployees_Update");
             // parms for stored procedure
@@ -294,10 +294,10 @@ namespace Employee
             objData.SetParameterInt("@LocationID", System.Convert.ToInt32(lngLocationID));
             objData.SetParameterInt("@PayTypeID", System.Convert.ToInt32(lngPayTypeID));
             objData.SetParameterInt("@SupervisorID", System.Convert.ToInt32(lngSupervisorID));
-            objData.SetParameterBit("@IsSup", System.Convert.ToBoolean(blIsSup));
+            objData.SetParameterBit("@IsSup", blIsSup);
             objData.SetParameterInt("@IsPrimaryContact", System.Convert.ToInt32(lngIsPrimaryContact));
             objData.SetParameterInt("@ZoneID", System.Convert.ToInt32(lngZoneID));
-            objData.SetParameterBit("@AllowAddDelete", System.Convert.ToBoolean(blAllowAddDelete));
+            objData.SetParameterBit("@AllowAddDelete", blAllowAddDelete);
             objData.SetParameterInt("@AllowPayroll", System.Convert.ToInt32(lngAllowPayroll));
             objData.SetParameterVarChar("@SSN", strSSN);
             objData.SetParameterVarChar("@Firstname", strFirstname);
@@ -311,12 +311,12 @@ namespace Employee
             objData.SetParameterVarChar("@PhoneNumber",strPhoneNumber );
             objData.SetParameterVarChar("@EmailAddr", strEmailAddr);
             objData.SetParameterVarChar("@JobTitle", strJobTitle);
-            objData.SetParameterDateTime("@BirthDate",  System.Convert.ToDateTime(dtBirthDate));
-            objData.SetParameterDateTime("@HireDate", System.Convert.ToDateTime(dtHireDate));
-            objData.SetParameterDecimal("@RegRate", System.Convert.ToDecimal(decRegRate));
-            objData.SetParameterDecimal("@OTRate", System.Convert.ToDecimal(decOTRate));
-            objData.SetParameterBit("@Active", System.Convert.ToBoolean(blActive));
-            objData.SetParameterBit("@IPExempt", System.Convert.ToBoolean(blIPExempt));
+            objData.SetParameterDateTime("@BirthDate",  dtBirthDate);
+            objData.SetParameterDateTime("@HireDate", dtHireDate);
+            objData.SetParameterDecimal("@RegRate", decRegRate);
+            objData.SetParameterDecimal("@OTRate", decOTRate);
+            objData.SetParameterBit("@Active", blActive);
+            objData.SetParameterBit("@IPExempt", blIPExempt);
             objData.SetParameterVarChar("@AtComp", strAtComp);
             objData.SetParameterVarChar("@EmpUserName", strEmpUserName);
             objData.SetParameterVarChar("@EmpPassword", strEmpPassword);
@@ -339,7 +339,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // ADO.NET connection
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             // connect to database, procedure to insert records
             objData.SetCommandInsert("sp_EmpEmployees_Insert");
             // parms for stored procedure
@@ -349,10 +349,10 @@ namespace Employee
             objData.SetParameterInt("@LocationID", System.Convert.ToInt32(lngLocationID));
             objData.SetParameterInt("@PayTypeID", System.Convert.ToInt32(lngPayTypeID));
             objData.SetParameterInt("@SupervisorID", System.Convert.ToInt32(lngSupervisorID));
-            objData.SetParameterBit("@IsSup", System.Convert.ToBoolean(blIsSup));
+            objData.SetParameterBit("@IsSup", blIsSup);
             objData.SetParameterInt("@IsPrimaryContact", System.Convert.ToInt32(lngIsPrimaryContact));
             objData.SetParameterInt("@ZoneID", System.Convert.ToInt32(lngZoneID));
-            objData.SetParameterBit("@AllowAddDelete", System.Convert.ToBoolean(blAllowAddDelete));
+            objData.SetParameterBit("@AllowAddDelete", blAllowAddDelete);
             objData.SetParameterInt("@AllowPayroll", System.Convert.ToInt32(lngAllowPayroll));
             objData.SetParameterVarChar("@SSN", strSSN);
             objData.SetParameterVarChar("@Firstname", strFirstname);
@@ -366,12 +366,12 @@ namespace Employee
             objData.SetParameterVarChar("@PhoneNumber", strPhoneNumber);
             objData.SetParameterVarChar("@EmailAddr", strEmailAddr);
             objData.SetParameterVarChar("@JobTitle", strJobTitle);
-            objData.SetParameterDateTime("@BirthDate", System.Convert.ToDateTime(dtBirthDate));
-            objData.SetParameterDateTime("@HireDate", System.Convert.ToDateTime(dtHireDate));
-            objData.SetParameterDecimal("@RegRate", System.Convert.ToDecimal(decRegRate));
-            objData.SetParameterDecimal("@OTRate", System.Convert.ToDecimal(decOTRate));
-            objData.SetParameterBit("@Active", System.Convert.ToBoolean(blActive));
-            objData.SetParameterBit("@IPExempt", System.Convert.ToBoolean(blIPExempt));
+            objData.SetParameterDateTime("@BirthDate", dtBirthDate);
+            objData.SetParameterDateTime("@HireDate", dtHireDate);
+            objData.SetParameterDecimal("@RegRate", decRegRate);
+            objData.SetParameterDecimal("@OTRate", decOTRate);
+            objData.SetParameterBit("@Active", blActive);
+            objData.SetParameterBit("@IPExempt", blIPExempt);
             objData.SetParameterVarChar("@AtComp", strAtComp);
             objData.SetParameterVarChar("@EmpUserName", strEmpUserName);
             objData.SetParameterVarChar("@EmpPassword", strEmpPassword);
@@ -396,7 +396,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // ADO.NET connection
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             // connect to database, procedure to update records
             objData.SetCommandUpdate("sp_EmpEmployees_DeActivate");
             // parms for stored procedure
@@ -419,7 +419,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // ADO.NET connection
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             // connect to database, procedure to update records
             objData.SetCommandUpdate("sp_EmpEmployees_ReActivate");
             // parms for stored procedure
@@ -445,7 +445,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // load parameters for stored procedure
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = sSQLLocal;
             objData.FillDataTableVistaDB();
             // validate process executed
@@ -469,7 +469,7 @@ namespace Employee
             EmpGlobal.csGlobal objGlobal = new EmpGlobal.csGlobal();
             EmpData.csData objData = new EmpData.csData();
             // load parameters for stored procedure
-            objData.ConnVistaDB = objGlobal.Conn.ToString();
+            objData.ConnVistaDB = objGlobal.Conn;
             objData.SQL = sSQLLocal;
             objData.FillDataTableVistaDB();
             // validate process executed
