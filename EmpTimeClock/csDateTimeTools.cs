@@ -21,13 +21,9 @@ namespace EmpTimeClock
                 // Parses with the current culture and rewrites as en-US, e.g. "31/12/2023 14:05"
                 // under a day-first culture becomes "12/31/2023 14:05". Seconds are dropped, and
                 // text that cannot be parsed throws FormatException, leaving the old value.
-                string startDate = value;
-
                 System.Globalization.CultureInfo en_US = new System.Globalization.CultureInfo("en-US");
-                DateTime dateVal = DateTime.Parse(startDate, System.Globalization.CultureInfo.CurrentCulture);
-                string sConvertedDate = dateVal.ToString("MM/dd/yyyy HH:mm", en_US);
-
-                sFromDate = sConvertedDate;
+                DateTime dateVal = DateTime.Parse(value, System.Globalization.CultureInfo.CurrentCulture);
+                sFromDate = dateVal.ToString("MM/dd/yyyy HH:mm", en_US);
             }
         }
 
@@ -40,13 +36,9 @@ namespace EmpTimeClock
             set
             {
                 // Same conversion as FromDate, kept separately for the end of a range.
-                string startDate = value;
-
                 System.Globalization.CultureInfo en_US = new System.Globalization.CultureInfo("en-US");
-                DateTime dateVal = DateTime.Parse(startDate, System.Globalization.CultureInfo.CurrentCulture);
-                string sConvertedDate = dateVal.ToString("MM/dd/yyyy HH:mm", en_US);
-
-                sToDate = sConvertedDate;
+                DateTime dateVal = DateTime.Parse(value, System.Globalization.CultureInfo.CurrentCulture);
+                sToDate = dateVal.ToString("MM/dd/yyyy HH:mm", en_US);
             }
         }
     }

@@ -206,7 +206,7 @@ namespace EmpTimeClock
             csData clsData = new csData();
             DataRow rowdata = null;
 
-            clsData.ConnVistaDB = gcls.Conn.ToString();
+            clsData.ConnVistaDB = gcls.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
 
@@ -276,7 +276,7 @@ namespace EmpTimeClock
             csData clsData = new csData();
             DataRow rowdata = null;
 
-            clsData.ConnVistaDB = gcls.Conn.ToString();
+            clsData.ConnVistaDB = gcls.Conn;
             clsData.SQL = sSQL;
             clsData.FillDataTableVistaDB();
 
@@ -337,15 +337,15 @@ namespace EmpTimeClock
             csGlobal gcls = new csGlobal();
             csData clsData = new csData();
 
-            clsData.ConnVistaDB = gcls.Conn.ToString();
+            clsData.ConnVistaDB = gcls.Conn;
             clsData.SetCommandUpdate("sp_EmpTimeClock_Update");
             // Convert.ToInt32 throws OverflowException for a long outside the Int32 range, before
             // anything is sent.
             clsData.SetParameterInt("@PlaceHolder", Convert.ToInt32(this.lngPlaceHolder));
             clsData.SetParameterInt("@EmpID", Convert.ToInt32(this.lngEmpID));
             clsData.SetParameterInt("@ZoneID", Convert.ToInt32(this.lngZoneID));
-            clsData.SetParameterDateTime("@Clockin", Convert.ToDateTime(this.dtClockin));
-            clsData.SetParameterDateTime("@ClockOut", Convert.ToDateTime(this.dtClockOut));
+            clsData.SetParameterDateTime("@Clockin", this.dtClockin);
+            clsData.SetParameterDateTime("@ClockOut", this.dtClockOut);
             clsData.SetParameterInt("@TransTypeID", Convert.ToInt32(this.lngTransTypeID));
             clsData.SetParameterInt("@AcctCodeID", Convert.ToInt32(this.lngAcctCodeID));
             clsData.SetParameterVarChar("@InAtIPAddr", this.strInAtIPAddr);
@@ -369,12 +369,12 @@ namespace EmpTimeClock
             csGlobal gcls = new csGlobal();
             csData clsData = new csData();
 
-            clsData.ConnVistaDB = gcls.Conn.ToString();
+            clsData.ConnVistaDB = gcls.Conn;
             clsData.SetCommandUpdate("sp_EmpTimeClock_Update_ClockIn");
             clsData.SetParameterInt("@PlaceHolder", Convert.ToInt32(this.lngPlaceHolder));
             clsData.SetParameterInt("@EmpID", Convert.ToInt32(this.lngEmpID));
             clsData.SetParameterInt("@ZoneID", Convert.ToInt32(this.lngZoneID));
-            clsData.SetParameterDateTime("@Clockin", Convert.ToDateTime(this.dtClockin));
+            clsData.SetParameterDateTime("@Clockin", this.dtClockin);
             clsData.SetParameterInt("@TransTypeID", Convert.ToInt32(this.lngTransTypeID));
             clsData.SetParameterInt("@AcctCodeID", Convert.ToInt32(this.lngAcctCodeID));
             clsData.SetParameterVarChar("@InAtIPAddr", this.strInAtIPAddr);
@@ -398,12 +398,12 @@ namespace EmpTimeClock
             csGlobal gcls = new csGlobal();
             csData clsData = new csData();
 
-            clsData.ConnVistaDB = gcls.Conn.ToString();
+            clsData.ConnVistaDB = gcls.Conn;
             clsData.SetCommandInsert("sp_EmpTimeClock_Insert");
             clsData.SetParameterInt("@EmpID", Convert.ToInt32(this.lngEmpID));
             clsData.SetParameterInt("@ZoneID", Convert.ToInt32(this.lngZoneID));
-            clsData.SetParameterDateTime("@Clockin", Convert.ToDateTime(this.dtClockin));
-            clsData.SetParameterDateTime("@ClockOut", Convert.ToDateTime(this.dtClockOut));
+            clsData.SetParameterDateTime("@Clockin", this.dtClockin);
+            clsData.SetParameterDateTime("@ClockOut", this.dtClockOut);
             clsData.SetParameterInt("@TransTypeID", Convert.ToInt32(this.lngTransTypeID));
             clsData.SetParameterInt("@AcctCodeID", Convert.ToInt32(this.lngAcctCodeID));
             clsData.SetParameterVarChar("@InAtIPAddr", this.strInAtIPAddr);
@@ -429,11 +429,11 @@ namespace EmpTimeClock
             csGlobal gcls = new csGlobal();
             csData clsData = new csData();
 
-            clsData.ConnVistaDB = gcls.Conn.ToString();
+            clsData.ConnVistaDB = gcls.Conn;
             clsData.SetCommandInsert("sp_EmpTimeClock_Insert_ClockIn");
             clsData.SetParameterInt("@EmpID", Convert.ToInt32(this.lngEmpID));
             clsData.SetParameterInt("@ZoneID", Convert.ToInt32(this.lngZoneID));
-            clsData.SetParameterDateTime("@Clockin", Convert.ToDateTime(this.dtClockin));
+            clsData.SetParameterDateTime("@Clockin", this.dtClockin);
             clsData.SetParameterInt("@TransTypeID", Convert.ToInt32(this.lngTransTypeID));
             clsData.SetParameterInt("@AcctCodeID", Convert.ToInt32(this.lngAcctCodeID));
             clsData.SetParameterVarChar("@InAtIPAddr", this.strInAtIPAddr);
