@@ -739,7 +739,7 @@ Public Class csCalcTime
     Private Sub LoadRounding()
         Dim cData As New EmpData.csData
         Dim cEmpGlobal As New EmpGlobal.csGlobal
-        cData.ConnVistaDB = cEmpGlobal.Conn.ToString
+        cData.ConnVistaDB = cEmpGlobal.Conn
         cData.SQL = "SELECT RoundingID, RecordedMinute, VarienceMinute FROM tblEmpMinuteRounding"
         cData.FillDataTableVistaDB()
         dtRounding = cData.DataOut

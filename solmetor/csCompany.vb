@@ -119,7 +119,7 @@ Public Class csCompany
         Dim StsRw As DataRow = Nothing
         Dim sSQL As String
 
-        oData.ConnVistaDB = oGlobal.Conn.ToString
+        oData.ConnVistaDB = oGlobal.Conn
 
         oData.SQL = "Select Count(CompanyID) From tblEmpCompanies Where [AdminPassword] = '" & sPassword.ToString.Replace("'", "''") & "'"
         oData.FillDataTableVistaDB()
@@ -142,7 +142,7 @@ Public Class csCompany
         Dim StsTbl As New DataTable("Administration")
         Dim StsRw As DataRow = Nothing
         Dim sSQL As String
-        oData.ConnVistaDB = oGlobal.Conn.ToString
+        oData.ConnVistaDB = oGlobal.Conn
 
         oData.SQL = "Select CompanyName From tblEmpCompanies "
         oData.FillDataTableVistaDB()

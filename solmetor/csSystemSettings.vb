@@ -281,7 +281,7 @@ Public Class csSystemSettings
         sSQL &= "      ,[AutoDeductMin]"
         sSQL &= "  FROM [tblEmpCompanies]"
 
-        cD.ConnVistaDB = cG.Conn.ToString
+        cD.ConnVistaDB = cG.Conn
         cD.SQL = sSQL
         cD.FillDataTableVistaDB()
         dt = cD.DataOut
@@ -332,7 +332,7 @@ Public Class csSystemSettings
         Dim cD As New EmpData.csData
         Dim cG As New Global.EmpGlobal.csGlobal
 
-        cD.ConnVistaDB = cG.Conn.ToString
+        cD.ConnVistaDB = cG.Conn
         cD.SQL = sData.ToString
         cD.UpdateDataVistaDB()
         ' The result does not report whether any row changed; it is True whenever

@@ -27,7 +27,7 @@ Public Class frmCreateAccount
         sSQL += ", EmpPassword = '" & Replace(txtAdminPassword.Text, "'", "''") & "' "
         sSQL += ("WHERE (((tblEmpEmployees.EmpID)=971)) ")
 
-        datConn.ConnVistaDB = Global1.Conn.ToString
+        datConn.ConnVistaDB = Global1.Conn
         datConn.SQL = sSQL
         datConn.UpdateDataVistaDB()
 
@@ -91,13 +91,13 @@ Public Class frmCreateAccount
         sSQL += ", DemStart = #" & Date.Today.ToString & "# "
         sSQL += ", DemEnd = #" & DateAdd(DateInterval.Day, 30, Date.Today) & "# "
 
-        datConn.ConnVistaDB = Global1.Conn.ToString
+        datConn.ConnVistaDB = Global1.Conn
         datConn.SQL = sSQL
         datConn.UpdateDataVistaDB()
 
         datConn = New EmpData.csData
         sSQL = "Select CompanyID From tblEmpCompanies"
-        datConn.ConnVistaDB = Global1.Conn.ToString
+        datConn.ConnVistaDB = Global1.Conn
         datConn.SQL = sSQL
         datConn.FillDataTableVistaDB()
         dt = datConn.DataOut

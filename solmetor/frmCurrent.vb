@@ -26,7 +26,7 @@ Friend Class frmCurrent
 
         str = "sp_Emp_Company_Load_Currently_Logged_In"
 
-        data.ConnVistaDB = global1.Conn.ToString
+        data.ConnVistaDB = global1.Conn
         data.SQL = str
         data.FillDataTableVistaDB()
         empss = data.DataOut

@@ -52,7 +52,7 @@ Public Class frmEditTimes
 
         If cboEmployee.SelectedIndex < 0 Then Exit Sub
 
-        cData.ConnVistaDB = cGlobal.Conn.ToString
+        cData.ConnVistaDB = cGlobal.Conn
         cData.SetSelectCommand("sp_EmpTimeClock_Select_Emp")
         cData.SetParameterInt("@EmpID", CInt(cboEmployee.SelectedValue))
         cData.ExecuteSelectSQL()

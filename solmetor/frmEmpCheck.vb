@@ -36,7 +36,7 @@ Public Class frmEmpCheck
         lblName.Text = sSSN
         lblPeriod.Text = "Pay week " & dBegin.ToShortDateString & " - " & dEnd.ToShortDateString
 
-        cData.ConnVistaDB = cGlobal.Conn.ToString
+        cData.ConnVistaDB = cGlobal.Conn
         cData.SetSelectCommand("sp_EmpTimeClock_Select_Week")
         cData.SetParameterVarChar("@EmailAddr", sSSN)
         cData.SetParameterDateTime("@BeginDate", dBegin)

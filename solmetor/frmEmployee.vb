@@ -55,7 +55,7 @@ Friend Class frmEmployee
         dtBirthDate.Value = Date.Now.ToShortDateString
         dtHireDate.Value = Date.Now.ToShortDateString
 
-        objData.ConnVistaDB = objGlobal.Conn.ToString
+        objData.ConnVistaDB = objGlobal.Conn
         ' Column order matters. Supervisor is column 0 and EmpID is column 1, and
         ' cboSupervisor_InitializeLayout and the Cells(1) lookups depend on that index.
         objData.SQL = "Select Lastname + ', ' + Firstname as Supervisor, EmpID FROM tblEmpEmployees Where IsSup = True Order By LastName"

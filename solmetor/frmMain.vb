@@ -91,7 +91,7 @@ Partial Friend Class frmMain
         sSQL = sSQL & "([EmpID], [Clockin] ,[TransTypeID]) "
         sSQL = sSQL & "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() & ", '" & Now.ToString() & "',0 )"
 
-        oEmp.ConnVistaDB = oGlobal.Conn.ToString
+        oEmp.ConnVistaDB = oGlobal.Conn
         oEmp.SQL = sSQL
 
         oEmp.UpdateDataVistaDB()
@@ -135,7 +135,7 @@ Partial Friend Class frmMain
 
             sSQL = "SELECT PlaceHolder FROM tblEmpTimeClock WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() & ")" & " AND ((ClockOut) Is Null))"
 
-            oEmp.ConnVistaDB = oGlobal.Conn.ToString
+            oEmp.ConnVistaDB = oGlobal.Conn
             oEmp.SQL = sSQL
             oEmp.FillDataTableVistaDB()
 
@@ -149,7 +149,7 @@ Partial Friend Class frmMain
 
             oEmp = New EmpData.csData
 
-            oEmp.ConnVistaDB = oGlobal.Conn.ToString
+            oEmp.ConnVistaDB = oGlobal.Conn
             oEmp.SQL = sSQL
 
             oEmp.UpdateDataVistaDB()
@@ -189,7 +189,7 @@ Partial Friend Class frmMain
 
             sSQL = "Select Count(EmpID) From tblEmpEmployees  WHERE EmpID = " & lEmpID.ToString & " and EmpPassword = '" & Replace(sPin, "'", "''") & "'"
 
-            oEmp.ConnVistaDB = oGlobal.Conn.ToString
+            oEmp.ConnVistaDB = oGlobal.Conn
             oEmp.SQL = sSQL
             oEmp.FillDataTableVistaDB()
 
@@ -272,7 +272,7 @@ Partial Friend Class frmMain
         oEmp = New EmpData.csData
         oGlobal = New EmpGlobal.csGlobal()
 
-        oEmp.ConnVistaDB = oGlobal.Conn.ToString
+        oEmp.ConnVistaDB = oGlobal.Conn
         sSQL = "sp_EmpEmployees_Load_List"
 
         oEmp.SQL = sSQL
@@ -454,7 +454,7 @@ Partial Friend Class frmMain
 
             sSQL = "Select EmpID, FirstName, LastName From tblEmpEmployees Where EmailAddr = '" & Replace(txtEmailAddress.Text, "'", "''") & "'"
 
-            oEmp.ConnVistaDB = oGlobal.Conn.ToString
+            oEmp.ConnVistaDB = oGlobal.Conn
             oEmp.SQL = sSQL
             oEmp.FillDataTableVistaDB()
 
@@ -558,7 +558,7 @@ Partial Friend Class frmMain
                     oData = New EmpData.csData
                     oGlobal = New EmpGlobal.csGlobal()
 
-                    oData.ConnVistaDB = oGlobal.Conn.ToString
+                    oData.ConnVistaDB = oGlobal.Conn
                     sSQL = "Select Count(EmpID) FROM tblEmpEmployees Where Active = 1"
 
                     oData.SQL = sSQL
@@ -827,7 +827,7 @@ Partial Friend Class frmMain
 
         sSQL = "SELECT ClockIn, ClockOut FROM tblEmpTimeClock WHERE (((EmpID)=" & sEmpID & ")" & " AND ((ClockOut) Is Null))"
 
-        oEmp.ConnVistaDB = oGlobal.Conn.ToString
+        oEmp.ConnVistaDB = oGlobal.Conn
         oEmp.SQL = sSQL
         oEmp.FillDataTableVistaDB()
 
@@ -967,7 +967,7 @@ Partial Friend Class frmMain
 
         sSQL = "Select ScreenOpt, PinCode From tblEmpCompanies "
 
-        oEmp.ConnVistaDB = oGlobal.Conn.ToString
+        oEmp.ConnVistaDB = oGlobal.Conn
         oEmp.SQL = sSQL
         oEmp.FillDataTableVistaDB()
 
@@ -1102,7 +1102,7 @@ Partial Friend Class frmMain
 
         sSQL = "Insert Into TmpHourBrakeDrown (DateIn) Values ('ABCDEFGHIJKLMNOPQRTUVWXYZABC')"
 
-        oEmp.ConnVistaDB = oGlobal.Conn.ToString
+        oEmp.ConnVistaDB = oGlobal.Conn
         oEmp.SQL = sSQL
         oEmp.FillDataTableVistaDB()
 
@@ -1135,7 +1135,7 @@ Partial Friend Class frmMain
 
         sSQL = "Select Top 1 AutoAfterHours From tblEmpCompanies"
 
-        oEmp.ConnVistaDB = oGlobal.Conn.ToString
+        oEmp.ConnVistaDB = oGlobal.Conn
         oEmp.SQL = sSQL
         oEmp.FillDataTableVistaDB()
 

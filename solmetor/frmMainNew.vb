@@ -142,7 +142,7 @@ Public Class frmMainNew
                 Dim dt2 As New DataTable("Employee")
 
                 SQL = "SELECT PlaceHolder FROM tblEmpTimeClock WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & ") AND ((ClockOut) Is Null))"
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = SQL
                 EmpData.FillDataTableVistaDB()
                 dt2 = EmpData.DataOut
@@ -199,7 +199,7 @@ Public Class frmMainNew
             CheckEmpPassword = True
 
             SQL = "Select Count(EmpID) From tblEmpEmployees  WHERE EmpID = " & lEmpID.ToString & " and EmpPassword = '" & Replace(sPin, "'", "''") & "'"
-            EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+            EmpData.ConnVistaDB = EmpGlobal.Conn
             EmpData.SQL = SQL
             EmpData.FillDataTableVistaDB()
             dt = EmpData.DataOut
@@ -272,7 +272,7 @@ Public Class frmMainNew
         Dim myglobal As New EmpGlobal.csGlobal()
         Dim SQL As String
 
-        EmpData.ConnVistaDB = myglobal.Conn.ToString()
+        EmpData.ConnVistaDB = myglobal.Conn
         SQL = "sp_EmpEmployees_Load_List"
         EmpData.SQL = SQL
         EmpData.FillDataTableVistaDB()
@@ -434,7 +434,7 @@ Public Class frmMainNew
             Dim dt As New DataTable("EmpID")
             dt2 = New DataTable("Employee")
 
-            EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+            EmpData.ConnVistaDB = EmpGlobal.Conn
             EmpData.SQL = SQL
             EmpData.FillDataTableVistaDB()
             dt = EmpData.DataOut
@@ -614,7 +614,7 @@ Public Class frmMainNew
         sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
 
         SQL = "SELECT ClockIn, ClockOut FROM tblEmpTimeClock WHERE (((EmpID)=" & sEmpID & ") AND ((ClockOut) Is Null))"
-        EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+        EmpData.ConnVistaDB = EmpGlobal.Conn
         EmpData.SQL = SQL
         EmpData.FillDataTableVistaDB()
         dt2 = EmpData.DataOut
@@ -715,7 +715,7 @@ Public Class frmMainNew
 
         sSQL = "Select ScreenOpt, PinCode From tblEmpCompanies "
 
-        EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+        EmpData.ConnVistaDB = EmpGlobal.Conn
         EmpData.SQL = sSQL
         EmpData.FillDataTableVistaDB()
         dt = EmpData.DataOut
@@ -829,7 +829,7 @@ Public Class frmMainNew
         Dim expsql As String = ""
         Dim SQL As String = "Insert Into TmpHourBrakeDrown (DateIn) Values ('ABCDEFGHIJKLMNOPQRTUVWXYZABC')"
 
-        EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+        EmpData.ConnVistaDB = EmpGlobal.Conn
 
         If EmpGlobal.sErr <> "" Then
             MessageBox.Show("PRIREVEL Time Clock was not able to communicate with you network database and has connected locally. Please verify that your server is running and the shared folder is accessible.", "ERROR Connecting to your Server", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -847,7 +847,7 @@ Public Class frmMainNew
         End If
 
         EmpData = New EmpData.csData()
-        EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+        EmpData.ConnVistaDB = EmpGlobal.Conn
 
         EmpData.SQL = "sp_Check_412"
         EmpData.FillDataTableVistaDB()
@@ -860,53 +860,53 @@ Public Class frmMainNew
             If System.IO.File.Exists(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\PRIREVEL Time Clock\UpdateReportingNew.txt") = True Then
 
                 EmpData = New EmpData.csData()
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
 
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All_40"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All_AutoLunch"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All_AutoLunch_40"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single_40"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single_AutoLunch"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single_AutoLunch_40"
                 EmpData.UpdateDataVistaDB()
                 EmpData = New EmpData.csData()
 
-                EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+                EmpData.ConnVistaDB = EmpGlobal.Conn
                 expsql = myReg.GetFileContents(System.Environment.GetFolderPath(System.Environment.SpecialFolder.CommonApplicationData) & "\PRIREVEL Time Clock\UpdateReportingNew.txt", "")
                 EmpData.SQL = expsql
                 EmpData.UpdateDataVistaDB()
@@ -925,7 +925,7 @@ Public Class frmMainNew
         Dim EmpGlobal As New EmpGlobal.csGlobal()
         Dim expsql As String = ""
 
-        EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+        EmpData.ConnVistaDB = EmpGlobal.Conn
         EmpData.SQL = "Select Top 1 AutoAfterHours From tblEmpCompanies"
         EmpData.FillDataTableVistaDB()
         If EmpData.ErrorReturn <> "" Then
@@ -983,7 +983,7 @@ Public Class frmMainNew
             Dim EmpGlobal As New EmpGlobal.csGlobal()
             Dim dt As New DataTable("Supervisors")
 
-            EmpData.ConnVistaDB = EmpGlobal.Conn.ToString()
+            EmpData.ConnVistaDB = EmpGlobal.Conn
             EmpData.SQL = "Select Count(EmpID) FROM tblEmpEmployees Where Active = 1"
             EmpData.FillDataTableVistaDB()
             dt = EmpData.DataOut

@@ -327,7 +327,7 @@ Friend Class frmOptions
 
         Dim sUpdate As String = "Insert Into TmpHourBrakeDrown (DateIn) Values ('ABCDEFGHIJKLMNOPQRTUVWXYZABC')"
 
-        clD.ConnVistaDB = gblO.Conn.ToString
+        clD.ConnVistaDB = gblO.Conn
 
         ' Without the file, no drop or script runs at all.
         If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\PRIREVEL Time Clock\" & "UpdateReportingNew.txt") Then
@@ -335,55 +335,55 @@ Friend Class frmOptions
             'Run SQL Update Statements
             clD = New EmpData.csData
             ' A fresh data object and connection string are used for each statement.
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             ' Each drop runs before the script is read, so the procedures stay absent until the
             ' script recreates them.
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All_40"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All_AutoLunch"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_All_AutoLunch_40"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single_40"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single_AutoLunch"
             clD.UpdateDataVistaDB()
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             clD.SQL = "DROP PROCEDURE sp_Emp_Payroll_Process_Single_AutoLunch_40"
             clD.UpdateDataVistaDB()
 
 
             clD = New EmpData.csData
-            clD.ConnVistaDB = gblO.Conn.ToString
+            clD.ConnVistaDB = gblO.Conn
             ' The whole file content is sent as one SQL statement, so it must be valid in a single
             ' execution.
             ss = clR.GetFileContents(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\PRIREVEL Time Clock\" & "UpdateReportingNew.txt", "")

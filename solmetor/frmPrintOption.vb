@@ -10,7 +10,7 @@ Friend Class frmPrintOption
         Dim cGlobal As New EmpGlobal.csGlobal
 
         sProcName = "sp_Emp_Payroll_Process_Single"
-        cData.ConnVistaDB = cGlobal.Conn.ToString
+        cData.ConnVistaDB = cGlobal.Conn
         cData.SQL = "Select EmpID, LastName + ', ' + FirstName As Employee From tblEmpEmployees Order By LastName, FirstName"
         cData.FillDataTableVistaDB()
         cboEmployee.DisplayMember = "Employee"

@@ -70,7 +70,7 @@ Friend Class frmPrintOptionMult
         sDateFrom = sDateFrom.Replace("00:00:00", "12:00:01 AM")
         sDateTo = sDateTo.Replace("00:00:00", "11:59:59 PM")
 
-        cReportData.ConnVistaDB = cGlobal.Conn.ToString
+        cReportData.ConnVistaDB = cGlobal.Conn
 
         'Create the Pay Periods table
         dtPayPeriods = New DataTable("PayPeriods")

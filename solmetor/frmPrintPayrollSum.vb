@@ -70,7 +70,7 @@ Friend Class frmPrintPayrollSum
         sFromDate = sFromDate.Replace("00:00:00", "12:00:01 AM")
         sToDate = sToDate.Replace("00:00:00", "11:59:59 PM")
 
-        csSQL.ConnVistaDB = csG.Conn.ToString
+        csSQL.ConnVistaDB = csG.Conn
 
         dtPayPeriods = New DataTable("PayPeriods")
         With dtPayPeriods

@@ -24,7 +24,7 @@ Friend Class frmSSN
 
         sSQL = "SELECT EmailAddr FROM tblEmpEmployees WHERE [EmailAddr] = '" & txtSSN.Text.ToString.Replace("'", "''") & "' " & vbTab & vbTab & vbTab & "and [EmpPassword] =  '" & txtPassword.Text.ToString.Replace("'", "''") & "'"
 
-        Data.ConnVistaDB = go.Conn.ToString
+        Data.ConnVistaDB = go.Conn
         Data.SQL = sSQL
         Data.FillDataTableVistaDB()
         datatable = Data.DataOut
