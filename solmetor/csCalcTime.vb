@@ -127,7 +127,7 @@ Public Class csCalcTime
             End If
         End If
 
-        Select Case cSettings.WKBeginDay.ToString
+        Select Case cSettings.WKBeginDay
             Case "Sunday"
             Case "Monday"
             Case "Tuesday"
@@ -401,7 +401,7 @@ Public Class csCalcTime
         '** Calculates Employee Totals ***
         '*********************************
         Dim drWrk As DataRow = Nothing
-        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay.ToString & "'"
+        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay & "'"
         Dim foundRows() As DataRow
         Dim i As Integer
         Dim dTot As Double = 0
@@ -442,7 +442,7 @@ Public Class csCalcTime
         '** Calculates Employee Totals ***
         '*********************************
         Dim drWrk As DataRow = Nothing
-        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay.ToString & "'"
+        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay & "'"
         Dim foundRows() As DataRow
         Dim i As Integer
         Dim dTot As Double = 0
@@ -467,7 +467,7 @@ Public Class csCalcTime
         '** Calculates Employee Totals ***
         '*********************************
         Dim drWrk As DataRow = Nothing
-        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay.ToString & "'"
+        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay & "'"
         Dim foundRows() As DataRow
         Dim i As Integer
         Dim dTot As Double = 0
@@ -487,7 +487,7 @@ Public Class csCalcTime
         '** Calculates Employee Totals ***
         '*********************************
         Dim drWrk As DataRow = Nothing
-        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay.ToString & "'"
+        Dim sSelect As String = "EmployeeID = '" & iEmp.ToString & "' and ClockDate = '" & sDay & "'"
         Dim foundRows() As DataRow
         Dim i As Integer
         Dim dTot As Double = 0

@@ -363,7 +363,7 @@ Public Class csSystemSettings
         ' date.
         If dtFrom = #12:00:00 AM# Then dtFrom = Date.Now()
 
-        Select Case WKBeginDay.ToString
+        Select Case WKBeginDay
             Case "Sunday"
                 ' DayOfWeek.ToString gives the enum name whatever the current culture is, so these
                 ' string cases match on any locale.
@@ -503,7 +503,7 @@ Public Class csSystemSettings
 
         ' The offsets here and in ReturnBeginPeriod must change together. Otherwise the two
         ' results stop being exactly six days apart.
-        Select Case WKBeginDay.ToString
+        Select Case WKBeginDay
             Case "Sunday"
                 Select Case dtFrom.DayOfWeek.ToString
                     Case "Sunday"

@@ -66,7 +66,7 @@ Public Class frmCreateAccount
             sSQL += ", UserModify = 0"
         End If
 
-        sSQL += ", WkBeginDay = '" & cboBeginDay.Text.ToString & "'"
+        sSQL += ", WkBeginDay = '" & cboBeginDay.Text & "'"
 
 
         sSQL += ", WkBeginTime = #" & cboBeginHour.SelectedRow.Cells.Item(0).Text & ":" & cboBeginMinute.SelectedRow.Cells.Item(0).Text & " " & cboBeginAMPM.SelectedRow.Cells.Item(0).Text & "# "

@@ -172,7 +172,7 @@ Friend Class frmEmployee
                     ' The default login is the first initial plus the last name, so "Ann" and
                     ' "Lee" give "ALee". Both names are checked above, so Substring(0, 1) has a
                     ' character to take. The password is only generated when the field is blank.
-                    txtEmailAddr.Text = txtEmployeeFirst.Text.Substring(0, 1).ToString & txtEmployeeLast.Text.ToString
+                    txtEmailAddr.Text = txtEmployeeFirst.Text.Substring(0, 1) & txtEmployeeLast.Text
                     If txtEmpPassword.Text = "" Then txtEmpPassword.Text = NewInitialPassword()
 
                 End If
@@ -265,7 +265,7 @@ Friend Class frmEmployee
                     ' This is the same default login rule as in MoveEmployeeToObject. It fires
                     ' when the last name loses focus and never overwrites an existing login or
                     ' password.
-                    txtEmailAddr.Text = txtEmployeeFirst.Text.Substring(0, 1).ToString & txtEmployeeLast.Text.ToString
+                    txtEmailAddr.Text = txtEmployeeFirst.Text.Substring(0, 1) & txtEmployeeLast.Text
                     If txtEmpPassword.Text = "" Then txtEmpPassword.Text = NewInitialPassword()
 
                 End If

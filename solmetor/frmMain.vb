@@ -62,12 +62,12 @@ Partial Friend Class frmMain
         oEmp = New EmpData.csData
         oGlobal = New EmpGlobal.csGlobal()
 
-        If npMain.FooterText.ToString() = "Waiting ........." Then
+        If npMain.FooterText = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
-        If IsDBNull(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString()) Then
+        If IsDBNull(lstEmployees.Selected.Rows(0).Cells(0).Text) Then
             MessageBox.Show("You must first select an Employee to clock them in.")
 
             cmdClockin.Visible = False
@@ -78,7 +78,7 @@ Partial Friend Class frmMain
             Exit Sub
         End If
 
-        If Not CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString())) Then
+        If Not CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text)) Then
             cmdClockin.Visible = False
             cmdClockOut.Visible = False
 
@@ -89,14 +89,14 @@ Partial Friend Class frmMain
 
         sSQL = "INSERT INTO [tblEmpTimeClock] "
         sSQL = sSQL & "([EmpID], [Clockin] ,[TransTypeID]) "
-        sSQL = sSQL & "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() & ", '" & Now.ToString() & "',0 )"
+        sSQL = sSQL & "VALUES (" & lstEmployees.Selected.Rows(0).Cells(0).Text & ", '" & Now.ToString() & "',0 )"
 
         oEmp.ConnVistaDB = oGlobal.Conn
         oEmp.SQL = sSQL
 
         oEmp.UpdateDataVistaDB()
 
-        MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(2).Text.ToString() & " was Clock In at " & TimeOfDay & " on " & Today & ".")
+        MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(2).Text & " was Clock In at " & TimeOfDay & " on " & Today & ".")
 
         lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Green
         lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Green
@@ -118,22 +118,22 @@ Partial Friend Class frmMain
         oEmp = New EmpData.csData
         oGlobal = New EmpGlobal.csGlobal()
 
-        If npMain.FooterText.ToString() = "Waiting ........." Then
+        If npMain.FooterText = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
-        ElseIf CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString())) Then
+        ElseIf CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text)) Then
             Dim oTempTable As DataTable = New DataTable("Employee")
 
-            sSQL = "SELECT PlaceHolder FROM tblEmpTimeClock WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() & ")" & " AND ((ClockOut) Is Null))"
+            sSQL = "SELECT PlaceHolder FROM tblEmpTimeClock WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text & ")" & " AND ((ClockOut) Is Null))"
 
             oEmp.ConnVistaDB = oGlobal.Conn
             oEmp.SQL = sSQL
@@ -154,7 +154,7 @@ Partial Friend Class frmMain
 
             oEmp.UpdateDataVistaDB()
 
-            MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(2).Text.ToString() & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
+            MessageBox.Show("Employee " & lstEmployees.Selected.Rows(0).Cells(2).Text & " was Clock OUT at " & TimeOfDay & " on " & Today & ".")
 
             lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Red
             lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Red
@@ -279,7 +279,7 @@ Partial Friend Class frmMain
         oEmp.FillDataTableVistaDB()
 
         If oEmp.ErrorReturn <> "" Then
-            MessageBox.Show(oEmp.ErrorReturn.ToString())
+            MessageBox.Show(oEmp.ErrorReturn)
         End If
 
         oTempTable = oEmp.DataOut
@@ -335,14 +335,14 @@ Partial Friend Class frmMain
 
     Private Sub lstEmployees_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstEmployees.DoubleClick
 		If AdminMode Then
-			If npMain.FooterText.ToString() = "Waiting ........." Then
+			If npMain.FooterText = "Waiting ........." Then
 				MessageBox.Show("Please click on an employee first.")
 				Exit Sub
 			End If
 			
 			Dim form As New frmEmployee
 			
-			form.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString()
+			form.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
 			form.WhatEmp = 2
             form.ShowDialog()
 
@@ -620,7 +620,7 @@ Partial Friend Class frmMain
                 Dim frm As frmEmployee = New frmEmployee
 
                 frm.CompanyID = lCompID
-                frm.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString()
+                frm.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
                 frm.WhatEmp = 2
                 frm.ShowDialog()
 
@@ -633,7 +633,7 @@ Partial Friend Class frmMain
                 Dim frm As frmEditTimes = New frmEditTimes
 
                 If lstEmployees.Selected.Rows.Count <> 0 Then
-                    frm.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString()
+                    frm.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
                 End If
 
                 frm.ShowDialog()
@@ -766,7 +766,7 @@ Partial Friend Class frmMain
             Exit Sub
         Else
 
-            Dim sMessage As String = "Are you sure that you want to De-Activate " & lstEmployees.Selected.Rows(0).Cells(2).Text.ToString() & " from the system?"
+            Dim sMessage As String = "Are you sure that you want to De-Activate " & lstEmployees.Selected.Rows(0).Cells(2).Text & " from the system?"
 
             If MessageBox.Show(sMessage, "", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.Yes Then
                 oEmp.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
@@ -792,12 +792,12 @@ Partial Friend Class frmMain
         ' Keep the correct person selected after going in and changing them and comming back out
         If sEmpID = "" Then
             lstEmployees.Rows(0).Selected = True
-            sEmpID = lstEmployees.Rows(0).Cells(0).Text.ToString()
+            sEmpID = lstEmployees.Rows(0).Cells(0).Text
 
             Call GetPerson()
         Else
             Do Until nRows = lstEmployees.Rows.Count
-                If lstEmployees.Rows(nRows).Cells(0).Text.ToString() = sEmpID Then
+                If lstEmployees.Rows(nRows).Cells(0).Text = sEmpID Then
                     lstEmployees.Rows(nRows).Selected = True
                     Exit Do
                 End If
@@ -818,12 +818,12 @@ Partial Friend Class frmMain
         oEmp = New EmpData.csData
         oGlobal = New EmpGlobal.csGlobal()
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If
 
-        sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString()
+        sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
 
         sSQL = "SELECT ClockIn, ClockOut FROM tblEmpTimeClock WHERE (((EmpID)=" & sEmpID & ")" & " AND ((ClockOut) Is Null))"
 
@@ -833,7 +833,7 @@ Partial Friend Class frmMain
 
         oTempTable = oEmp.DataOut
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString() = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If

@@ -79,27 +79,27 @@ Public Class frmMainNew
         Dim EmpData As New EmpData.csData()
         Dim EmpGlobal As New EmpGlobal.csGlobal()
 
-        If bsiStatus.Caption.ToString = "Waiting ........." Then
+        If bsiStatus.Caption = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
-        If IsDBNull(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString) Then
+        If IsDBNull(lstEmployees.Selected.Rows(0).Cells(0).Text) Then
             MessageBox.Show("You must first select an Employee to clock them in.")
         Else
-            If CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString)) = True Then
+            If CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text)) = True Then
 
                 Dim ctc As New EmpTimeClock.csEmpTimeClock
-                ctc.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString()
+                ctc.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
                 ctc.TransTypeID = 0
                 ctc.Clockin = Now
 
                 ctc.InsertEmpTimeClockClockIn()
 
                 If ctc.ErrorReturn <> "" Then
-                    MessageBox.Show(ctc.ErrorReturn.ToString)
+                    MessageBox.Show(ctc.ErrorReturn)
                 Else
-                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " was Clocked In at " & TimeOfDay & " on " & Today & ".", "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text & " was Clocked In at " & TimeOfDay & " on " & Today & ".", "Clock In", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Green
                     lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Green
                 End If
@@ -123,31 +123,31 @@ Public Class frmMainNew
         Dim EmpData As New EmpData.csData()
         Dim EmpGlobal As New EmpGlobal.csGlobal()
 
-        If bsiStatus.Caption.ToString = "Waiting ........." Then
+        If bsiStatus.Caption = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
         End If
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
         Else
-            If CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text.ToString)) = True Then
+            If CheckEmpPassword(Convert.ToInt32(lstEmployees.Selected.Rows(0).Cells(0).Text)) = True Then
 
 
                 Dim dt2 As New DataTable("Employee")
 
-                SQL = "SELECT PlaceHolder FROM tblEmpTimeClock WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text.ToString & ") AND ((ClockOut) Is Null))"
+                SQL = "SELECT PlaceHolder FROM tblEmpTimeClock WHERE (((EmpID)=" & lstEmployees.Selected.Rows(0).Cells(0).Text & ") AND ((ClockOut) Is Null))"
                 EmpData.ConnVistaDB = EmpGlobal.Conn
                 EmpData.SQL = SQL
                 EmpData.FillDataTableVistaDB()
                 dt2 = EmpData.DataOut
                 If dt2.Rows.Count = 0 Then
-                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " is not clocked in.")
+                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text & " is not clocked in.")
                     FillIt()
                     Exit Sub
                 End If
@@ -160,9 +160,9 @@ Public Class frmMainNew
                 cxc.UpdateEmpTimeClock()
 
                 If cxc.ErrorReturn <> "" Then
-                    MessageBox.Show(cxc.ErrorReturn.ToString)
+                    MessageBox.Show(cxc.ErrorReturn)
                 Else
-                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text.ToString & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Red
                     lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Red
                 End If
@@ -277,7 +277,7 @@ Public Class frmMainNew
         EmpData.SQL = SQL
         EmpData.FillDataTableVistaDB()
         If EmpData.ErrorReturn <> "" Then
-            MessageBox.Show(EmpData.ErrorReturn.ToString)
+            MessageBox.Show(EmpData.ErrorReturn)
         End If
         EmpList = EmpData.DataOut
         If Not EmpList Is Nothing Then
@@ -340,14 +340,14 @@ Public Class frmMainNew
 
         If AdminMode Then
 
-            If bsiStatus.Caption.ToString = "Waiting ........." Then
+            If bsiStatus.Caption = "Waiting ........." Then
                 MessageBox.Show("Please click on an employee first.")
                 Exit Sub
             End If
 
             Dim eform As New frmEmployee
 
-            eform.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+            eform.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
             eform.WhatEmp = 2
             eform.ShowDialog()
 
@@ -561,7 +561,7 @@ Public Class frmMainNew
             Exit Sub
         End If
 
-        Dim sMsg As String = "Are you sure that you want to De-Activate " + lstEmployees.Selected.Rows(0).Cells(2).Text.ToString + " from the system?"
+        Dim sMsg As String = "Are you sure that you want to De-Activate " + lstEmployees.Selected.Rows(0).Cells(2).Text + " from the system?"
         If MessageBox.Show(sMsg, "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
             ssmyEmp.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
 
@@ -583,12 +583,12 @@ Public Class frmMainNew
 
         If sEmpID = "" Then
             lstEmployees.Rows(0).Selected = True
-            sEmpID = lstEmployees.Rows(0).Cells(0).Text.ToString
+            sEmpID = lstEmployees.Rows(0).Cells(0).Text
             GetPerson()
         Else
             i = 0
             While i <> lstEmployees.Rows.Count
-                If lstEmployees.Rows(i).Cells(0).Text.ToString = sEmpID Then
+                If lstEmployees.Rows(i).Cells(0).Text = sEmpID Then
                     lstEmployees.Rows(i).Selected = True
                     Exit Sub
                 End If
@@ -606,12 +606,12 @@ Public Class frmMainNew
         Dim EmpData As New EmpData.csData()
         Dim EmpGlobal As New EmpGlobal.csGlobal()
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If
 
-        sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+        sEmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
 
         SQL = "SELECT ClockIn, ClockOut FROM tblEmpTimeClock WHERE (((EmpID)=" & sEmpID & ") AND ((ClockOut) Is Null))"
         EmpData.ConnVistaDB = EmpGlobal.Conn
@@ -619,7 +619,7 @@ Public Class frmMainNew
         EmpData.FillDataTableVistaDB()
         dt2 = EmpData.DataOut
 
-        If lstEmployees.Selected.Rows(0).Cells(0).Text.ToString = Nothing Then
+        If lstEmployees.Selected.Rows(0).Cells(0).Text = Nothing Then
             MessageBox.Show("You must first select an Employee to clock them in.")
             Exit Sub
         End If
@@ -1046,7 +1046,7 @@ Public Class frmMainNew
         Dim eform As New frmEmployee
 
         eform.CompanyID = lCompID
-        eform.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text.ToString
+        eform.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
         eform.WhatEmp = 2
         eform.ShowDialog()
         FillIt()
@@ -1059,7 +1059,7 @@ Public Class frmMainNew
         Dim fEditTime As New frmEditTimes
 
         If lstEmployees.Selected.Rows.Count <> 0 Then
-            fEditTime.EmpID = (lstEmployees.Selected.Rows(0).Cells(0).Text.ToString)
+            fEditTime.EmpID = (lstEmployees.Selected.Rows(0).Cells(0).Text)
         End If
 
         fEditTime.ShowDialog()

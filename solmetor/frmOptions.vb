@@ -28,24 +28,24 @@ Friend Class frmOptions
         Dim sHour As String = ""
         Dim sMinutes As String = ""
         Dim sngFoundRow As Integer = 0
-        Dim dtcTime As Date = CDate(Date.Now.ToString)
+        Dim dtcTime As Date
 
         With ss
             'Load company level configuration settings into form
             ' company information tab
-            txtCompanyName.Text = .CompanyName.ToString()
-            txtAddress.Text = .Street.ToString()
-            txtCity.Text = .City.ToString()
-            txtState.Text = .State.ToString()
-            txtPostal.Text = .PostalCode.ToString()
+            txtCompanyName.Text = .CompanyName
+            txtAddress.Text = .Street
+            txtCity.Text = .City
+            txtState.Text = .State
+            txtPostal.Text = .PostalCode
 
-            txtOfficePhone.Text = .OfficePhone.ToString()
-            txtFaxPhone.Text = .FaxPhone.ToString()
-            txtAdminPassword.Text = .AdminPassword.ToString()
-            txtContactEmail.Text = .EmailContact.ToString()
+            txtOfficePhone.Text = .OfficePhone
+            txtFaxPhone.Text = .FaxPhone
+            txtAdminPassword.Text = .AdminPassword
+            txtContactEmail.Text = .EmailContact
 
             ' Payroll Options Tab
-            cboRounding.Rows(CInt(.PRounding.ToString())).Selected = True
+            cboRounding.Rows(.PRounding).Selected = True
 
             wkBeginTime = .WKBeginTime.ToString()
             dtcTime = CDate(wkBeginTime)
@@ -64,7 +64,7 @@ Friend Class frmOptions
             ' This is a linear search on column 0. If nothing matches, no row is selected here and
             ' the row chosen in Load stays selected.
             While Not sngFoundRow = cboBeginDay.Rows.Count
-                If Me.cboBeginDay.Rows(sngFoundRow).Cells(0).Text = Trim(.WKBeginDay.ToString) Then
+                If Me.cboBeginDay.Rows(sngFoundRow).Cells(0).Text = Trim(.WKBeginDay) Then
                     cboBeginDay.Rows(sngFoundRow).Selected = True
                     Exit While
                 End If
@@ -95,7 +95,7 @@ Friend Class frmOptions
                 ' AM/PM is read from the last two characters of the stored begin time, so that
                 ' string must end in "AM" or "PM". A value shorter than two characters makes
                 ' Substring throw.
-                If Me.cboBeginAMPM.Rows(sngFoundRow).Cells(0).Text = wkBeginTime.Substring(Len(wkBeginTime) - 2, 2).ToString() Then
+                If Me.cboBeginAMPM.Rows(sngFoundRow).Cells(0).Text = wkBeginTime.Substring(Len(wkBeginTime) - 2, 2) Then
                     cboBeginAMPM.Rows(sngFoundRow).Selected = True
                     Exit While
                 End If
@@ -191,7 +191,7 @@ Friend Class frmOptions
         If optUserModifyNo.Checked Then sUpdate = sUpdate & ", 0"
         If optSupAccountCodesYes.Checked Then sUpdate = sUpdate & ", 1"
         If optSupAccountCodesNo.Checked Then sUpdate = sUpdate & ", 0"
-        sUpdate = sUpdate & ", '" & cboBeginDay.Text.ToString.Replace("'", "''") & "'"
+        sUpdate = sUpdate & ", '" & cboBeginDay.Text.Replace("'", "''") & "'"
         ' Builds the begin time as "hh:mm AM/PM", for example "08:30 PM". This is the same shape
         ' LoadCompanyInformation parses back with CDate and the two-character suffix.
         sUpdate = sUpdate & ", '" & cboBeginHour.SelectedRow.Cells(0).Text & ":" & cboBeginMinute.SelectedRow.Cells(0).Text & " " & cboBeginAMPM.SelectedRow.Cells(0).Text & "' "
@@ -276,8 +276,7 @@ Friend Class frmOptions
     ''' </summary>
     Private Sub ueNavigation_ItemClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles ueNavigation.ItemClick
         HideTabs()
-        Dim x As String = e.Item.Key
-        Select Case x
+        Select Case e.Item.Key
 
             Case "1"
                 utOptions.Tabs("Company Information").Visible = True

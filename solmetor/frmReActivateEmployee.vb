@@ -23,7 +23,7 @@ Public Class frmReActivateEmployee
             Else
                 ' Cell 0 is the hidden first column; it must hold a numeric employee ID or CInt
                 ' throws.
-                myEmployee.EmpID = CInt(Me.lstCurrent.Selected.Rows(0).Cells(0).Text.ToString)
+                myEmployee.EmpID = CInt(Me.lstCurrent.Selected.Rows(0).Cells(0).Text)
 
                 myEmployee.ReActivateEmployee()
                 ' The main window refreshes first; this grid then reloads so the reactivated

@@ -22,7 +22,7 @@ Friend Class frmSSN
         Dim datarow As DataRow
 
 
-        sSQL = "SELECT EmailAddr FROM tblEmpEmployees WHERE [EmailAddr] = '" & txtSSN.Text.ToString.Replace("'", "''") & "' " & vbTab & vbTab & vbTab & "and [EmpPassword] =  '" & txtPassword.Text.ToString.Replace("'", "''") & "'"
+        sSQL = "SELECT EmailAddr FROM tblEmpEmployees WHERE [EmailAddr] = '" & txtSSN.Text.Replace("'", "''") & "' " & vbTab & vbTab & vbTab & "and [EmpPassword] =  '" & txtPassword.Text.Replace("'", "''") & "'"
 
         Data.ConnVistaDB = go.Conn
         Data.SQL = sSQL
