@@ -16,7 +16,7 @@ Friend Class frmPrintOptionMult
     Protected sProcName As String = "sp_Emp_Payroll_Process_All"
     Protected Overridable Sub SetProcParameters(ByVal cReportData As EmpData.csData)
     End Sub
-    Private Sub frmPrintOption_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintOptionMult_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The default range is the last seven days up to today.
         dtFrom.Value = DateAdd(DateInterval.Day, -7, Date.Today)
@@ -34,12 +34,12 @@ Friend Class frmPrintOptionMult
         Dim lHoursWorked As Double = 0.0
         Dim lHours As Double = 0.0
         Dim lOTHours As Double = 0.0
-        Dim l20OTHours As Double
-        Dim lDaysWorked As Double = 0.0
+        Dim lOneFiveOTHours As Double
+        Dim lTwoOTHours As Double = 0.0
         Dim sSelect As String = ""
         Dim iCounter As Integer = 0
         Dim dtPayPeriods As DataTable
-        Dim iRow As Integer = 0
+        Dim iPeriod As Integer = 0
         Dim iCounter2 As Integer = 0
         Dim dtFillDate As New DataTable("FillDate")
         Dim cData As New EmpData.csData
@@ -57,9 +57,6 @@ Friend Class frmPrintOptionMult
 
         sDateFrom = dtFrom.DateTime.Date.ToString
         sDateTo = dtTo.DateTime.Date.ToString
-
-        tmpDateFrom = dtFrom.DateTime.Date.ToString
-        tmpDateTo = dtTo.DateTime.Date.ToString
 
         ' Moves the start to one second after midnight and the end to one second before the next
         ' midnight. Replace only matches if the current culture prints midnight as "12:00:00 AM"
@@ -90,24 +87,24 @@ Friend Class frmPrintOptionMult
         ' periods start at ReturnBeginPeriod of the day after the previous end and are cut off at
         ' dtTo. The loop ends on the first period whose end reaches dtTo, so it relies on
         ' ReturnEndPeriod moving forward.
-        iRow = 1
+        iPeriod = 1
         tmpDateFrom = dtFrom.Value
         tmpDateTo = cSettings.ReturnEndPeriod(tmpDateFrom)
 
         'Set the periods into the pay periods table
 
-        Do While iRow <> -1
+        Do While iPeriod <> -1
             drNewRow = dtPayPeriods.NewRow
-            drNewRow("PeriodID") = iRow.ToString
+            drNewRow("PeriodID") = iPeriod.ToString
             drNewRow("PeriodFrom") = tmpDateFrom
             drNewRow("PeriodTo") = tmpDateTo
             dtPayPeriods.Rows.Add(drNewRow)
             If tmpDateTo >= dtTo.Value Then
-                iRow = -1
+                iPeriod = -1
             Else
                 tmpDateFrom = cSettings.ReturnBeginPeriod(DateAdd(DateInterval.Day, 1, tmpDateTo))
                 tmpDateTo = cSettings.ReturnEndPeriod(DateAdd(DateInterval.Day, 1, tmpDateTo))
-                iRow += 1
+                iPeriod += 1
                 If tmpDateTo > dtTo.Value Then
                     tmpDateTo = dtTo.Value
                 End If
@@ -238,8 +235,8 @@ Friend Class frmPrintOptionMult
 
                     For Each drEmp In dtEmps.Rows
                         lHours = 0
-                        l20OTHours = 0
-                        lDaysWorked = 0
+                        lOneFiveOTHours = 0
+                        lTwoOTHours = 0
 
                         For Each drNewRow In dtPayPeriods.Rows
                             ' A worked row (TransTypeID 0) counts in the period of its DateIn,
@@ -263,8 +260,7 @@ Friend Class frmPrintOptionMult
                             If lHoursWorked >= 40 Then
                                 lOTHours = (lHoursWorked - 40)
                                 lHours = lHours + 40
-                                lOTHours = lOTHours
-                                l20OTHours = l20OTHours + lOTHours
+                                lOneFiveOTHours = lOneFiveOTHours + lOTHours
                             Else
                                 lHours = lHours + (lHoursWorked)
                             End If
@@ -279,8 +275,8 @@ Friend Class frmPrintOptionMult
                             ' own share. Format rounds to two decimals, and the string is parsed
                             ' back into the Double column, so 6.456 becomes 6.46.
                             drNewRow("RegTime") = Format((lHours), "##.#0")
-                            drNewRow("OneFiveOTTime") = Format((l20OTHours), "##.#0")
-                            drNewRow("TWOOTime") = Format((lDaysWorked), "##.#0")
+                            drNewRow("OneFiveOTTime") = Format((lOneFiveOTHours), "##.#0")
+                            drNewRow("TWOOTime") = Format((lTwoOTHours), "##.#0")
                         Next
 
                     Next
@@ -288,8 +284,8 @@ Friend Class frmPrintOptionMult
 
                     For Each drEmp In dtEmps.Rows
                         lHours = 0
-                        l20OTHours = 0
-                        lDaysWorked = 0
+                        lOneFiveOTHours = 0
+                        lTwoOTHours = 0
                         ' Daily totals run per DateIn over the whole range. The pay periods play
                         ' no part in this branch.
                         sSelect = "EmpID = '" & drEmp("EmpID") & "'"
@@ -325,11 +321,11 @@ Friend Class frmPrintOptionMult
                                 lHoursWorked = lHoursWorked - 480
 
                                 If lHoursWorked >= 240 Then
-                                    l20OTHours = (l20OTHours + 4)
+                                    lOneFiveOTHours = (lOneFiveOTHours + 4)
                                     lHoursWorked = lHoursWorked - 240
-                                    lDaysWorked = lDaysWorked + (lHoursWorked / 60)
+                                    lTwoOTHours = lTwoOTHours + (lHoursWorked / 60)
                                 Else
-                                    l20OTHours = (l20OTHours + (lHoursWorked / 60))
+                                    lOneFiveOTHours = (lOneFiveOTHours + (lHoursWorked / 60))
                                 End If
 
                             Else
@@ -344,8 +340,8 @@ Friend Class frmPrintOptionMult
                         For iCounter = 0 To dRows.Length - 1
                             drNewRow = dRows(iCounter)
                             drNewRow("RegTime") = Format((lHours), "##.#0")
-                            drNewRow("OneFiveOTTime") = Format((l20OTHours), "##.#0")
-                            drNewRow("TWOOTime") = Format((lDaysWorked), "##.#0")
+                            drNewRow("OneFiveOTTime") = Format((lOneFiveOTHours), "##.#0")
+                            drNewRow("TWOOTime") = Format((lTwoOTHours), "##.#0")
                         Next
 
                     Next

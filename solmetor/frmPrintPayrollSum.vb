@@ -17,7 +17,7 @@ Friend Class frmPrintPayrollSum
     Private dtEmployees As New DataTable("Employees")
     Private dtReportData As New DataTable("ReportDate")
 
-    Private Sub frmPrintOption_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPrintPayrollSum_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The default range is the last seven days through today.
         dtFrom.Value = DateAdd(DateInterval.Day, -7, Date.Today)
@@ -39,7 +39,7 @@ Friend Class frmPrintPayrollSum
         Dim wTempTotal As Double = 0.0
         Dim wTotal As Double = 0.0
         Dim sFilter As String = ""
-        Dim nEmpID As Integer = 0
+        Dim nReportRow As Integer = 0
         Dim dtPayPeriods As DataTable
         Dim nPeriod As Integer = 0
         Dim nRow As Integer = 0
@@ -57,9 +57,6 @@ Friend Class frmPrintPayrollSum
 
         sFromDate = dtFrom.DateTime.Date.ToString
         sToDate = dtTo.DateTime.Date.ToString
-
-        dFromDate = dtFrom.DateTime.Date.ToString
-        dToDate = dtTo.DateTime.Date.ToString
 
         ' Date.ToString follows the current culture. These swaps widen the query to run from one
         ' second after midnight on the From day to 11:59:59 PM on the To day, so punches on the
@@ -212,8 +209,8 @@ Friend Class frmPrintPayrollSum
         ' A value of 0 keeps the hour split the procedure returned, 1 uses the weekly rule, and
         ' any higher value uses the daily rule.
         If cSettings.OTOption >= 1 Then
-            For nEmpID = 0 To dtReportData.Rows.Count - 1
-                dRow = dtReportData.Rows(nEmpID)
+            For nReportRow = 0 To dtReportData.Rows.Count - 1
+                dRow = dtReportData.Rows(nReportRow)
                 ' Clearing these is required before the daily split, which treats RegTime = 0 as
                 ' "not yet counted".
                 dRow("RegTime") = 0
@@ -222,8 +219,8 @@ Friend Class frmPrintPayrollSum
             Next
 
             'Get all Employees
-            For nEmpID = 0 To dtReportData.Rows.Count - 1
-                dRowWork = dtReportData.Rows(nEmpID)
+            For nReportRow = 0 To dtReportData.Rows.Count - 1
+                dRowWork = dtReportData.Rows(nReportRow)
 
                 ' This only compares with the previous row, so the procedure's rows must arrive
                 ' grouped by EmpID; otherwise an employee is listed and processed more than once.
@@ -266,7 +263,6 @@ Friend Class frmPrintPayrollSum
 
                             wTempTotal = wRTotal - 40
                             wTotal = wTotal + 40
-                            wTempTotal = wTempTotal
                             w15Total = w15Total + wTempTotal
                         Else
                             wTotal = wTotal + wRTotal
