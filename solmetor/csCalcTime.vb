@@ -683,18 +683,18 @@ Public Class csCalcTime
     ''' 120) = 30 minutes, so "2D 2H 30M".
     ''' </summary>
     Public Sub CalcAll()
-        Dim lMin As Long = 0
-        Dim lHrs As Long = 0
-        Dim lDay As Long = 0
+        Dim lDayMinutes As Long = 0
+        Dim lHourMinutes As Long = 0
+        Dim lDayHours As Long = 0
         RoundTime()
         CalcTMinutes()
         CalcTHours()
         CalcTDays()
-        lDay = lDays * 24
-        lHours = lHours - lDay
-        lMin = lDays * 1440
-        lHrs = lHours * 60
-        lMinutes = lMinutes - (lMin + lHrs)
+        lDayHours = lDays * 24
+        lHours = lHours - lDayHours
+        lDayMinutes = lDays * 1440
+        lHourMinutes = lHours * 60
+        lMinutes = lMinutes - (lDayMinutes + lHourMinutes)
         CalcDaysHours()
     End Sub
 

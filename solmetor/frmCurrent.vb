@@ -21,17 +21,14 @@ Friend Class frmCurrent
         Dim data As New EmpData.csData
         Dim global1 As New EmpGlobal.csGlobal
 
-        Dim empss As New DataTable("Employees")
-        Dim str As String
-
-        str = "sp_Emp_Company_Load_Currently_Logged_In"
+        Dim dtEmployees As New DataTable("Employees")
 
         data.ConnVistaDB = global1.Conn
-        data.SQL = str
+        data.SQL = "sp_Emp_Company_Load_Currently_Logged_In"
         data.FillDataTableVistaDB()
-        empss = data.DataOut
+        dtEmployees = data.DataOut
 
-        lstCurrent.DataSource = empss.DefaultView
+        lstCurrent.DataSource = dtEmployees.DefaultView
 
 
         data = Nothing

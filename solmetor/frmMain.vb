@@ -57,7 +57,6 @@ Partial Friend Class frmMain
         Dim oEmp As EmpData.csData
         Dim oGlobal As EmpGlobal.csGlobal
         Dim sSQL As String
-        Dim sPW As String = ""
 
         oEmp = New EmpData.csData
         oGlobal = New EmpGlobal.csGlobal()
@@ -112,8 +111,6 @@ Partial Friend Class frmMain
         Dim oGlobal As EmpGlobal.csGlobal
         Dim sSQL As String
         Dim oDataRow As DataRow
-
-        Dim sPW As String = ""
 
         oEmp = New EmpData.csData
         oGlobal = New EmpGlobal.csGlobal()
@@ -310,11 +307,7 @@ Partial Friend Class frmMain
     End Sub
 
     Private Sub frmMain_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-
         frmOptions.Close()
-        eventArgs.Cancel = Cancel
 	End Sub
 
     Private Sub frmMain_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -435,9 +428,8 @@ Partial Friend Class frmMain
 
     End Sub
 	
-	Private Sub txtSSN_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
+	Private Sub txtEmailAddress_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-		Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
 		If KeyCode = System.Windows.Forms.Keys.Enter Then
             Dim oEmp As EmpData.csData
@@ -775,8 +767,6 @@ Partial Friend Class frmMain
                 If oEmp.ErrorReturn <> "" Then
                     MessageBox.Show(oEmp.ErrorReturn)
                 End If
-
-                Dim sEmp As String = ""
 
                 FillIt()
 

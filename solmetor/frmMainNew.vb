@@ -73,12 +73,6 @@ Public Class frmMainNew
 #Region "Buttons"
 
     Private Sub cmdClockin_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClockin.Click
-        Dim SQL As String = ""
-        Dim dr As DataRow
-
-        Dim EmpData As New EmpData.csData()
-        Dim EmpGlobal As New EmpGlobal.csGlobal()
-
         If bsiStatus.Caption = "Waiting ........." Then
             MessageBox.Show("Please click on an employee first.")
             Exit Sub
@@ -153,20 +147,20 @@ Public Class frmMainNew
                 End If
                 dr = dt2.Rows(0)
 
-                Dim cxc As New EmpTimeClock.csEmpTimeClock
-                cxc.PlaceHolder = dr(0)
-                cxc.SelectEmpTimeClock()
-                cxc.ClockOut = Now()
-                cxc.UpdateEmpTimeClock()
+                Dim ctc As New EmpTimeClock.csEmpTimeClock
+                ctc.PlaceHolder = dr(0)
+                ctc.SelectEmpTimeClock()
+                ctc.ClockOut = Now()
+                ctc.UpdateEmpTimeClock()
 
-                If cxc.ErrorReturn <> "" Then
-                    MessageBox.Show(cxc.ErrorReturn)
+                If ctc.ErrorReturn <> "" Then
+                    MessageBox.Show(ctc.ErrorReturn)
                 Else
                     MessageBox.Show(lstEmployees.Selected.Rows(0).Cells(2).Text & " was Clocked OUT at " & TimeOfDay & " on " & Today & ".", "Clock Out", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     lstEmployees.Selected.Rows(0).Cells(1).Appearance.BackColor = Color.Red
                     lstEmployees.Selected.Rows(0).Cells(1).Appearance.ForeColor = Color.Red
                 End If
-                cxc = Nothing
+                ctc = Nothing
 
             End If
         End If
@@ -193,8 +187,8 @@ Public Class frmMainNew
             Dim dt As New DataTable("GetPin")
             Dim dr As DataRow
 
-            Dim ptest As New frmPin
-            ptest.ShowDialog()
+            Dim fPin As New frmPin
+            fPin.ShowDialog()
 
             CheckEmpPassword = True
 
@@ -299,7 +293,7 @@ Public Class frmMainNew
         SelectPerson()
     End Sub
 
-    Private Sub frmMain_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmMainNew_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
         Try
 
@@ -319,7 +313,7 @@ Public Class frmMainNew
 
     End Sub
 
-    Private Sub frmMain_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+    Private Sub frmMainNew_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
 
     End Sub
 
@@ -413,9 +407,8 @@ Public Class frmMainNew
         End If
     End Sub
 
-    Private Sub txtSSN_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
+    Private Sub txtEmailAddress_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtEmailAddress.KeyDown
         Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
 
         If KeyCode = System.Windows.Forms.Keys.Enter Then
 
@@ -551,7 +544,7 @@ Public Class frmMainNew
 
     Private Sub DeleteEmployee()
 
-        Dim ssmyEmp As New Employee.csEmployee
+        Dim oEmp As New Employee.csEmployee
         If lstEmployees.Rows.Count = 1 Then
             MessageBox.Show("You only have one active employee please add a new employee before deactivating this one.", "Delete Employee", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -563,13 +556,12 @@ Public Class frmMainNew
 
         Dim sMsg As String = "Are you sure that you want to De-Activate " + lstEmployees.Selected.Rows(0).Cells(2).Text + " from the system?"
         If MessageBox.Show(sMsg, "", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2) = DialogResult.Yes Then
-            ssmyEmp.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
+            oEmp.EmpID = lstEmployees.Selected.Rows(0).Cells(0).Text
 
-            ssmyEmp.DeActivateEmployee()
-            If ssmyEmp.ErrorReturn <> "" Then
-                MessageBox.Show(ssmyEmp.ErrorReturn)
+            oEmp.DeActivateEmployee()
+            If oEmp.ErrorReturn <> "" Then
+                MessageBox.Show(oEmp.ErrorReturn)
             End If
-            Dim sName As String = ""
             FillIt()
         End If
 
@@ -645,11 +637,11 @@ Public Class frmMainNew
 
     End Sub
 
-    Private Sub frmMain_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
+    Private Sub frmMainNew_MinimumSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MinimumSizeChanged
         AddIconToTray(Me)
     End Sub
 
-    Private Sub frmMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub frmMainNew_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If Me.WindowState = FormWindowState.Minimized Then AddIconToTray(Me)
     End Sub
 
@@ -740,7 +732,7 @@ Public Class frmMainNew
 
     End Sub
 
-    Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmMainNew_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
 
         Dim myReg As New csRegistration()
         Dim myComp As New csCompany()

@@ -5,7 +5,7 @@ Friend Class frmPin
 	Inherits DevExpress.XtraBars.Ribbon.RibbonForm
 	
 
-	Private Sub cmdCalcel_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
+	Private Sub cmdCancel_ClickEvent(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdCancel.Click
 		' An empty value means cancelled; an empty typed password reaches the main window the same
 		' way.
 		frmMainNew.GlobalForm.sPin = ""
@@ -15,7 +15,6 @@ Friend Class frmPin
   
 	Private Sub txtPin_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtPIN.KeyDown
 		Dim KeyCode As Short = eventArgs.KeyCode
-	Dim Shift As Short = eventArgs.KeyData \ &H10000
 		
 		' Enter submits like Continue, writing the value to the main form before closing.
 		If KeyCode = System.Windows.Forms.Keys.Enter Then

@@ -45,20 +45,12 @@ Friend Class frmSSN
         OKCLick()
     End Sub
 
-    Private Sub txtSSN_KeyDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyEventArgs) Handles txtSSN.KeyDown
-        Dim KeyCode As Short = eventArgs.KeyCode
-        Dim Shift As Short = eventArgs.KeyData \ &H10000
-
-
-    End Sub
-
     Private Sub frmSSN_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         txtSSN.Select()
     End Sub
 
     Private Sub txtPassword_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPassword.KeyDown
         Dim KeyCode As Short = e.KeyCode
-        Dim Shift As Short = e.KeyData \ &H10000
 
         If KeyCode = System.Windows.Forms.Keys.Enter Then
             OKCLick()
