@@ -42,7 +42,6 @@ Friend Class frmPrintOptionMult
         Dim iPeriod As Integer = 0
         Dim iCounter2 As Integer = 0
         Dim dtFillDate As New DataTable("FillDate")
-        Dim cData As New EmpData.csData
         Dim cReportData As New EmpData.csData
         Dim cGlobal As New EmpGlobal.csGlobal
         Dim oldCursor As Cursor = Me.Cursor

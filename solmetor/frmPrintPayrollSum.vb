@@ -44,7 +44,6 @@ Friend Class frmPrintPayrollSum
         Dim nPeriod As Integer = 0
         Dim nRow As Integer = 0
         Dim dtReportData As New DataTable("FillDate")
-        Dim csData As New csData
         Dim csSQL As New csData
         Dim csG As New EmpGlobal.csGlobal
         Dim saveCursor As System.Windows.Forms.Cursor = Cursor
